@@ -1,0 +1,28 @@
+namespace PERCENTLib {
+    using System;
+    using System.Runtime.CompilerServices;
+    using System.Runtime.InteropServices;
+    using System.Reflection;
+
+    /// <summary>
+    /// ComSourceInterfaces names _DPercentEvents as the event source, which ties the control's
+    /// events to the delegates.
+    /// </summary>
+    [ComImport, ClassInterface((short) 0), Guid("A0ED9404-6466-11CF-BC8B-207402C10627"), ComSourceInterfaces("PERCENTLib._DPercentEvents\0\0"), TypeLibType((short) 38)]
+    [DefaultMember("_PortionValue")]
+    public class PercentClass : _DPercent, Percent, _DPercentEvents_Event {
+        // Methods
+        [DispId(-552), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        public virtual extern void AboutBox();
+        /// <summary>
+        /// The DispIds must match the control's dispatch table, because calls go through IDispatch
+        /// by these numbers.
+        /// </summary>
+        [DispId(0x32), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        public virtual extern void Redraw();
+        [DispId(0x33), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        public virtual extern void RedrawStatic();
+        [DispId(0x31), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        public virtual extern void ShowPropertyPage();
+    }
+}
