@@ -33,7 +33,7 @@ Partial Public Class Home
         ChargerPower.Value = ((HOLDING_REGISTERS(0, 0)) / 10 * (HOLDING_REGISTERS(1, 1) / 10))
         ' dec_bin fills Status(1..8) from the given value. Every later Status test reads whichever
         ' dec_bin call ran last.
-        dec_bin(HOLDING_REGISTERS(1, 2))
+        _functions.dec_bin(HOLDING_REGISTERS(1, 2))
 
         If Status(1) = 1 Then
             ActiveOutputOnState._Value = True
@@ -116,7 +116,7 @@ Partial Public Class Home
             ChargerStateForTime.Text = "15V/30V Test Mode Remaining"
         End If
 
-        dec_bin(HOLDING_REGISTERS(2, 2))
+        _functions.dec_bin(HOLDING_REGISTERS(2, 2))
 
 
         Dim MOSfet As String = ""
@@ -303,7 +303,7 @@ Partial Public Class Home
         BoostInitiateTimer._Value = HOLDING_REGISTERS(5, 1)
 
         ' get_nibble sets low_nibble and high_nibble, which are shown as "low.high".
-        get_nibble(HOLDING_REGISTERS(5, 2))
+        _functions.get_nibble(HOLDING_REGISTERS(5, 2))
         SetLabelText_threadsafe(charger_hardware_firmware, "SNTL150P v" + low_nibble.ToString + "." + high_nibble.ToString)
 
         ChargerPWM.PointerValue = HOLDING_REGISTERS(6, 0)
@@ -396,7 +396,7 @@ Partial Public Class Home
 
         charger_active_relay1configuration = HOLDING_REGISTERS(19, 2)
         ' Status now holds the relay configuration bits, and only bits 1 to 7 are shown.
-        dec_bin(HOLDING_REGISTERS(19, 2))
+        _functions.dec_bin(HOLDING_REGISTERS(19, 2))
 
         If Status(1) = 1 Then
             ab1.BackColor = Color.Lime
@@ -527,10 +527,10 @@ Partial Public Class Home
             chargerstatus(4) = "Battery Missing! Output at " + Format(tempvalue, "0.0").ToString + "V"
         End If
 
-        pievalue(1) = three_bytes(EEPROM(46), EEPROM(47), EEPROM(48))
+        pievalue(1) = _functions.three_bytes(EEPROM(46), EEPROM(47), EEPROM(48))
         ' usage_result_to_time sets the shared usage_days/hours/mins fields, so they must be read
         ' right after each call. The Try blocks ignore values the controls reject.
-        usage_result_to_time(pievalue(1))
+        _functions.usage_result_to_time(pievalue(1))
         Try
             history_ac_days.Value = usage_days
             history_ac_hours.Value = usage_hours
@@ -538,7 +538,7 @@ Partial Public Class Home
         Catch ex As Exception
         End Try
 
-        usage_result_to_time(three_bytes(EEPROM(50), EEPROM(51), EEPROM(52)))
+        _functions.usage_result_to_time(_functions.three_bytes(EEPROM(50), EEPROM(51), EEPROM(52)))
         Try
             poweron_mins.Value = usage_mins
             poweron_hours.Value = usage_hours
@@ -547,21 +547,21 @@ Partial Public Class Home
         End Try
 
         Try
-            usage_result_to_time(three_bytes(EEPROM(54), EEPROM(55), EEPROM(56)))
+            _functions.usage_result_to_time(_functions.three_bytes(EEPROM(54), EEPROM(55), EEPROM(56)))
             history_charging_days.Value = usage_days
             history_charging_hours.Value = usage_hours
             history_charging_mins.Value = usage_mins
         Catch ex As Exception
         End Try
 
-        charger_active_batchnumber = two_bytes(EEPROM(59), EEPROM(58)).ToString
+        charger_active_batchnumber = _functions.two_bytes(EEPROM(59), EEPROM(58)).ToString
 
         ' When both bytes 210 and 211 read 255, the batch number keeps its two-byte form;
         ' otherwise it uses four bytes.
         If (EEPROM(210) = (255)) And (EEPROM(211) = (255)) Then
-            charger_active_batchnumber = two_bytes(EEPROM(59), EEPROM(58)).ToString
+            charger_active_batchnumber = _functions.two_bytes(EEPROM(59), EEPROM(58)).ToString
         Else
-            charger_active_batchnumber = four_bytes(EEPROM(59), EEPROM(58), EEPROM(211), EEPROM(210)).ToString
+            charger_active_batchnumber = _functions.four_bytes(EEPROM(59), EEPROM(58), EEPROM(211), EEPROM(210)).ToString
         End If
 
         charger_active_batterydetectaction = EEPROM(60)
@@ -578,8 +578,8 @@ Partial Public Class Home
         SetLabelText_threadsafe(CurrentBattDetectVoltage, Format((charger_active_batterydetectvoltage / 10), "0.0"))
 
 
-        pievalue(3) = three_bytes(EEPROM(70), EEPROM(71), EEPROM(72))
-        usage_result_to_time(pievalue(3))
+        pievalue(3) = _functions.three_bytes(EEPROM(70), EEPROM(71), EEPROM(72))
+        _functions.usage_result_to_time(pievalue(3))
         Try
             history_float_days.Value = usage_days
             history_float_hours.Value = usage_hours
@@ -587,8 +587,8 @@ Partial Public Class Home
         Catch ex As Exception
         End Try
 
-        pievalue(2) = three_bytes(EEPROM(74), EEPROM(75), EEPROM(76))
-        usage_result_to_time(pievalue(2))
+        pievalue(2) = _functions.three_bytes(EEPROM(74), EEPROM(75), EEPROM(76))
+        _functions.usage_result_to_time(pievalue(2))
         Try
             history_battmissing_days.Value = usage_days
             history_battmissing_hours.Value = usage_hours
@@ -596,20 +596,20 @@ Partial Public Class Home
         Catch ex As Exception
         End Try
 
-        pievalue(4) = three_bytes(EEPROM(78), EEPROM(79), EEPROM(80))
+        pievalue(4) = _functions.three_bytes(EEPROM(78), EEPROM(79), EEPROM(80))
         Try
-            usage_result_to_time(pievalue(4))
+            _functions.usage_result_to_time(pievalue(4))
         Catch ex As Exception
         End Try
 
-        pievalue(5) = three_bytes(EEPROM(82), EEPROM(83), EEPROM(84))
+        pievalue(5) = _functions.three_bytes(EEPROM(82), EEPROM(83), EEPROM(84))
         Try
-            usage_result_to_time(pievalue(5))
+            _functions.usage_result_to_time(pievalue(5))
         Catch ex As Exception
         End Try
 
         ' Boost time shown is the sum of the two boost counters.
-        usage_result_to_time(pievalue(4) + pievalue(5))
+        _functions.usage_result_to_time(pievalue(4) + pievalue(5))
         Try
             history_boost_days.Value = usage_days
             history_boost_hours.Value = usage_hours
@@ -617,7 +617,7 @@ Partial Public Class Home
         Catch ex As Exception
         End Try
 
-        charger_active_commissioning = two_bytes(EEPROM(87), EEPROM(86))
+        charger_active_commissioning = _functions.two_bytes(EEPROM(87), EEPROM(86))
         SetLabelText_threadsafe(CurrentCommissioningcharge, charger_active_commissioning.ToString)
 
         charger_active_alarmholdofftime = EEPROM(88)
@@ -628,12 +628,12 @@ Partial Public Class Home
         If charger_active_alarmholdofftime < 253 Then SetLabelText_threadsafe(CurrentAlarmHoldoff, ((charger_active_alarmholdofftime - 2).ToString + " sec"))
 
         Try
-            history_boostcounter.Value = three_bytes(EEPROM(90), EEPROM(91), EEPROM(92))
+            history_boostcounter.Value = _functions.three_bytes(EEPROM(90), EEPROM(91), EEPROM(92))
         Catch ex As Exception
         End Try
 
         Try
-            history_acfailurescounter.Value = three_bytes(EEPROM(94), EEPROM(95), EEPROM(96))
+            history_acfailurescounter.Value = _functions.three_bytes(EEPROM(94), EEPROM(95), EEPROM(96))
         Catch ex As Exception
         End Try
 
@@ -696,25 +696,25 @@ Partial Public Class Home
         ' part from 225–234, and splash text from 235–254.
         charger_active_datecode = ""
         For i = 215 To 218
-            charger_active_datecode = charger_active_datecode + return_string(EEPROM(i))
+            charger_active_datecode = charger_active_datecode + _functions.return_string(EEPROM(i))
         Next
         SetLabelText_threadsafe(connection_datecode, charger_active_datecode)
 
         charger_active_serialnumber = ""
         For i = 219 To 224
-            charger_active_serialnumber = charger_active_serialnumber + return_string(EEPROM(i))
+            charger_active_serialnumber = charger_active_serialnumber + _functions.return_string(EEPROM(i))
         Next
         SetLabelText_threadsafe(connection_serialnumber, charger_active_serialnumber)
 
         charger_active_stockcode = ""
         For i = 225 To 234
-            charger_active_stockcode = charger_active_stockcode + return_string(EEPROM(i))
+            charger_active_stockcode = charger_active_stockcode + _functions.return_string(EEPROM(i))
         Next
         SetLabelText_threadsafe(connection_part, charger_active_stockcode)
 
         charger_active_splashscreen = ""
         For i = 235 To 254
-            charger_active_splashscreen = charger_active_splashscreen + return_string(EEPROM(i))
+            charger_active_splashscreen = charger_active_splashscreen + _functions.return_string(EEPROM(i))
         Next
         SetLabelText_threadsafe(currentchargersplashscreen, charger_active_splashscreen)
 

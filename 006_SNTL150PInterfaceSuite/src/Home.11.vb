@@ -193,7 +193,7 @@ Partial Public Class Home
         UpdateEEPROMOnScreen()
         ' The first-read refresh runs only while initial_sdr_connections is True. The flag is
         ' cleared before the refresh, so later updates skip this block.
-        If initial_sdr_connections = True And SDR_150P_CheckInitialStatus() = read_all_settings_connection Then
+        If initial_sdr_connections = True And _150P.SDR_150P_CheckInitialStatus() = read_all_settings_connection Then
             'connected to charger for the first time to update fault logs
 
             Form2.Close()
@@ -211,7 +211,7 @@ Partial Public Class Home
             erase_all_eeprom = False
         End If
 
-        If ccl_stock_setup = True And SDR_150P_CheckFullSetupStatus() = write_all_settings_maximum Then
+        If ccl_stock_setup = True And _150P.SDR_150P_CheckFullSetupStatus() = write_all_settings_maximum Then
             Form2.Close()
             Form5.Close()
             ccl_stock_setup = False
@@ -224,7 +224,7 @@ Partial Public Class Home
                 ' State 8 is current control mode. Autocalibration starts it with the PC in
                 ' control.
                 user_new_charger_state = 8
-                SDR_150P_New_Charger_State()
+                _150P.SDR_150P_New_Charger_State()
                 Form3.Show()
             End If
         End If
@@ -248,9 +248,9 @@ Partial Public Class Home
             program_state = 1
             If charger_active_state = 8 Then program_state = 2
             If charger_active_state = 11 Then program_state = 3
-            If program_state > 0 Then SDR_150P_Connected()
-            If program_state = 2 And pc_test_control = True Then SDR_150P_Test_Mode()
-            If program_state = 3 And pc_voltage_control = True Then SDR_150P_Remote_Mode()
+            If program_state > 0 Then _150P.SDR_150P_Connected()
+            If program_state = 2 And pc_test_control = True Then _150P.SDR_150P_Test_Mode()
+            If program_state = 3 And pc_voltage_control = True Then _150P.SDR_150P_Remote_Mode()
         End If
 
         'cycles interface into test mode form and charger state when pc_test_control is enabled and charger is in state 8 (Current control mode)

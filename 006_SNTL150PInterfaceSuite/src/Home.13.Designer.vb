@@ -4,6 +4,7 @@ Partial Class Home
     Friend WithEvents Label303 As System.Windows.Forms.Label
     Friend WithEvents Label180 As System.Windows.Forms.Label
     Friend WithEvents ccl_setup As SNTL150P_Interface_Suite.Usercontrols.gradiant_button
+    Friend WithEvents ccl_calibrate As SNTL150P_Interface_Suite.Usercontrols.gradiant_button
     Friend WithEvents Label175 As System.Windows.Forms.Label
     Friend WithEvents cclsetup_stockcode As System.Windows.Forms.ComboBox
     Friend WithEvents cclsetup_serialnumber As System.Windows.Forms.RichTextBox

@@ -662,7 +662,7 @@ Public Structure FLASHWINFO
     End Sub
     Public Delegate Sub AddListItem_Delegate(ByVal Label As ComboBox, ByVal text As String)
     Public Delegate Sub SetTextboxText_Delegate(ByVal Label As TextBox, ByVal text As String)
-    Public Sub SetLabelText_threadsafe(ByVal Label As Label, ByVal text As String)
+    Public Sub SetLabelText_threadsafe(ByVal Label As Windows.Forms.Label, ByVal text As String)
         ' SetLabelText is thread safe, so is called by comms thread
         If Label.InvokeRequired Then
             Dim x As New SetLabelText_Delegate(AddressOf SetLabelText_threadsafe)
@@ -718,7 +718,7 @@ Public Structure FLASHWINFO
 
     End Sub
     Public Delegate Sub SetProgressBar_Delegate(ByVal Label As ProgressBar, ByVal value As Integer)
-    Public Delegate Sub SetLabelText_Delegate(ByVal Label As Label, ByVal text As String)
+    Public Delegate Sub SetLabelText_Delegate(ByVal Label As Windows.Forms.Label, ByVal text As String)
     Public Delegate Sub SetMaskedTextboxText_Delegate(ByVal Label As MaskedTextBox, ByVal text As String)
 
     Private Sub superuser_code_change_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles superuser_code_change.Click

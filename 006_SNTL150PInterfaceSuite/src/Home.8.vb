@@ -44,7 +44,7 @@ Partial Public Class Home
             ' The input setting is copied from register 16, column 2. That way a profile upload
             ' re-sends the charger's current value instead of changing it.
             user_input_setting = HOLDING_REGISTERS(16, 2)
-            SDR_150P_Write_Profile_Settings()
+            _150P.SDR_150P_Write_Profile_Settings()
         End If
     End Sub
 
@@ -231,14 +231,14 @@ Partial Public Class Home
             End If
             ' The argument order decides which alarm lands in which position of the packed value.
             ' It must stay in step with return_decimal.
-            user_relay_function = return_decimal(Alarm_Mainsfail.Checked, Alarms_Short.Checked, Alarms_BattMissing.Checked, Alarm_NTCShort.Checked, Alarms_High.Checked, Alarms_ChargeFail.Checked, Alarms_low.Checked, Alarms_incorrect.Checked)
+            user_relay_function = _functions.return_decimal(Alarm_Mainsfail.Checked, Alarms_Short.Checked, Alarms_BattMissing.Checked, Alarm_NTCShort.Checked, Alarms_High.Checked, Alarms_ChargeFail.Checked, Alarms_low.Checked, Alarms_incorrect.Checked)
             ' The master/slave status is 0 when master is enabled and 88 otherwise.
             If enablemaster.Checked = True Then
                 user_master_slave_status = 0
             Else
                 user_master_slave_status = 88
             End If
-            SDR_150P_Write_Global_Settings()
+            _150P.SDR_150P_Write_Global_Settings()
         End If
     End Sub
 
@@ -287,14 +287,14 @@ Partial Public Class Home
     Private Sub ChargeHistory_Refresh_Click(sender As System.Object, e As System.EventArgs) Handles ChargeHistory_Refresh.Click
         If program_state > 0 And program_paused = False Then
             ChargeHistory_Refresh.Enabled = False
-            SDR_150P_Read_History()
+            _150P.SDR_150P_Read_History()
         End If
     End Sub
 
     Private Sub ChargeHistory_Reset_Click_1(sender As System.Object, e As System.EventArgs) Handles ChargeHistory_Reset.Click
         If program_state > 0 And program_paused = False Then
             ChargeHistory_Reset.Enabled = False
-            SDR_150P_Erase_History()
+            _150P.SDR_150P_Erase_History()
         End If
     End Sub
 
@@ -549,14 +549,14 @@ Partial Public Class Home
     Private Sub resetChargerTimers_Click_1(sender As System.Object, e As System.EventArgs) Handles resetChargerTimers.Click
         If program_state > 0 And program_paused = False Then
             resetChargerTimers.Enabled = False
-            SDR_150P_Erase_Timers()
+            _150P.SDR_150P_Erase_Timers()
         End If
     End Sub
 
     Private Sub CPU_reset_Click(sender As System.Object, e As System.EventArgs) Handles CPU_reset.Click
         If program_state > 0 And program_paused = False Then
             CPU_reset.Enabled = False
-            SDR_150P_Restart()
+            _150P.SDR_150P_Restart()
         End If
     End Sub
 
@@ -566,7 +566,7 @@ Partial Public Class Home
             ' Test mode is requested as charger state 8 with pc_test_control set; stopping sends
             ' state 0 and clears the flag.
             user_new_charger_state = 8
-            SDR_150P_New_Charger_State()
+            _150P.SDR_150P_New_Charger_State()
         End If
     End Sub
 
@@ -574,14 +574,14 @@ Partial Public Class Home
         If program_state > 0 And program_paused = False Then
             pc_test_control = False
             user_new_charger_state = 0
-            SDR_150P_New_Charger_State()
+            _150P.SDR_150P_New_Charger_State()
         End If
     End Sub
 
     Private Sub VCM_Start_Click(sender As System.Object, e As System.EventArgs) Handles VCM_Start.Click
         If program_state > 0 And program_paused = False Then
             pc_voltage_control = True
-            SDR_150P_Remote_Mode()
+            _150P.SDR_150P_Remote_Mode()
         End If
     End Sub
 
@@ -591,7 +591,7 @@ Partial Public Class Home
             ' The state-0 command is issued before pc_voltage_control is cleared, so the flag is
             ' still set when that command goes out.
             user_new_charger_state = 0
-            SDR_150P_New_Charger_State()
+            _150P.SDR_150P_New_Charger_State()
             pc_voltage_control = False
         End If
     End Sub
@@ -654,7 +654,7 @@ Partial Public Class Home
             If findinvaliddetails Then
                 MsgBox("Invalid details. Cannot Update", MsgBoxStyle.Information, "Sentinel Interface Suite")
             Else
-                SDR_150P_Write_Charger_ID()
+                _150P.SDR_150P_Write_Charger_ID()
             End If
         End If
     End Sub

@@ -341,7 +341,7 @@ Partial Public Class Home
             applicationaccesslevel.Text = "View Level Only"
             Panel_SerialData.Enabled = False
 
-            brivivia_login_disabled()
+            ccl_login_disabled()
 
             view_passkeys.Visible = False
 
@@ -391,7 +391,7 @@ Partial Public Class Home
             applicationaccesslevel.Text = "Engineer Log In"
             Panel_SerialData.Enabled = False
 
-            brivivia_login_disabled()
+            ccl_login_disabled()
 
             view_passkeys.Visible = True
 
@@ -436,7 +436,7 @@ Partial Public Class Home
             applicationaccesslevel.Text = "Manager Log In"
             Panel_SerialData.Enabled = False
 
-            brivivia_login_disabled()
+            ccl_login_disabled()
 
             view_passkeys.Visible = True
 
@@ -481,7 +481,7 @@ Partial Public Class Home
             applicationaccesslevel.Text = "BRIVIVIA Log In"
             Panel_SerialData.Enabled = True
 
-            brivivia_login_enabled()
+            ccl_login_enabled()
 
             view_passkeys.Visible = True
 
@@ -775,7 +775,7 @@ Partial Public Class Home
             End If
 
             If user_new_charger_state > 0 Then
-                SDR_150P_New_Charger_State()
+                _150P.SDR_150P_New_Charger_State()
             End If
         End If
     End Sub

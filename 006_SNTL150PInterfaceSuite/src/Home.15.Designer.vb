@@ -1,0 +1,7 @@
+Partial Class Home
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart6()
+    End Sub
+End Class
