@@ -10,7 +10,7 @@ Public Class Form2
             ' Only the first flag that is set is shown, in this order: read, setup, erase.
             If Home.initial_sdr_connections = True Then
                 Me.update_form_progress("Reading " + _150P.SDR_150P_CheckInitialStatus.ToString + " of " + Home.read_all_settings_connection.ToString, 0, Home.read_all_settings_connection, _150P.SDR_150P_CheckInitialStatus)
-            ElseIf Home.brivivia_stock_setup = True Then
+            ElseIf Home.ccl_stock_setup = True Then
                 Me.update_form_progress("Updating " + _150P.SDR_150P_CheckFullSetupStatus.ToString + " of " + Home.write_all_settings_maximum.ToString, 0, Home.write_all_settings_maximum, _150P.SDR_150P_CheckFullSetupStatus)
             ElseIf Home.erase_all_eeprom = True Then
                 Me.update_form_progress("Erasing EEPROM " + Home.erase_all_eeprom_progress.ToString + " of " + Home.erase_all_eeprom_maximum.ToString, 0, Home.erase_all_eeprom_maximum, Home.erase_all_eeprom_progress)

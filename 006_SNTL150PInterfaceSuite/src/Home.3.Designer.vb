@@ -629,7 +629,7 @@ Partial Class Home
         Me.settings_environment_panel.Controls.Add(Me.remember_logon)
         Me.settings_environment_panel.Controls.Add(Me.loginattemptcode)
         Me.settings_environment_panel.Controls.Add(Me.applicationaccesslevel)
-        Me.settings_environment_panel.Controls.Add(Me.Panel_brivivia)
+        Me.settings_environment_panel.Controls.Add(Me.Panel_ccl)
         Me.settings_environment_panel.Controls.Add(Me.Panel_manager)
         Me.settings_environment_panel.Controls.Add(Me.view_passkeys)
         Me.settings_environment_panel.Controls.Add(Me.Panel_engineer)
@@ -675,16 +675,16 @@ Partial Class Home
         Me.loginattemptcode.TabIndex = 195
         Me.loginattemptcode.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel_brivivia
+        'Panel_ccl
         '
-        Me.Panel_brivivia.Controls.Add(Me.Label61)
-        Me.Panel_brivivia.Controls.Add(Me.BRIVIVIA_Passkey)
-        Me.Panel_brivivia.Controls.Add(Me.Label65)
-        Me.Panel_brivivia.Controls.Add(Me.Gradiant_button17)
-        Me.Panel_brivivia.Location = New System.Drawing.Point(7, 248)
-        Me.Panel_brivivia.Name = "Panel_brivivia"
-        Me.Panel_brivivia.Size = New System.Drawing.Size(364, 58)
-        Me.Panel_brivivia.TabIndex = 196
+        Me.Panel_ccl.Controls.Add(Me.Label61)
+        Me.Panel_ccl.Controls.Add(Me.CCL_Passkey)
+        Me.Panel_ccl.Controls.Add(Me.Label65)
+        Me.Panel_ccl.Controls.Add(Me.Gradiant_button17)
+        Me.Panel_ccl.Location = New System.Drawing.Point(7, 248)
+        Me.Panel_ccl.Name = "Panel_ccl"
+        Me.Panel_ccl.Size = New System.Drawing.Size(364, 58)
+        Me.Panel_ccl.TabIndex = 196
         '
         'Label61
         '
@@ -695,15 +695,15 @@ Partial Class Home
         Me.Label61.TabIndex = 192
         Me.Label61.Text = "Full Access"
         '
-        'BRIVIVIA_Passkey
+        'CCL_Passkey
         '
-        Me.BRIVIVIA_Passkey.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BRIVIVIA_Passkey.Location = New System.Drawing.Point(6, 30)
-        Me.BRIVIVIA_Passkey.Name = "BRIVIVIA_Passkey"
-        Me.BRIVIVIA_Passkey.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
-        Me.BRIVIVIA_Passkey.Size = New System.Drawing.Size(128, 23)
-        Me.BRIVIVIA_Passkey.TabIndex = 194
-        Me.BRIVIVIA_Passkey.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.CCL_Passkey.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CCL_Passkey.Location = New System.Drawing.Point(6, 30)
+        Me.CCL_Passkey.Name = "CCL_Passkey"
+        Me.CCL_Passkey.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.CCL_Passkey.Size = New System.Drawing.Size(128, 23)
+        Me.CCL_Passkey.TabIndex = 194
+        Me.CCL_Passkey.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label65
         '

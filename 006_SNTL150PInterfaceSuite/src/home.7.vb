@@ -270,8 +270,8 @@ Partial Public Class Home
         End If
 
         If userloginlevel(0) = False And userloginlevel(1) = False And userloginlevel(2) = True Then
-            BRIVIVIA_Passkey.Text = programpasskey(2)
-            BRIVIVIA_Passkey.PasswordChar = ""
+            CCL_Passkey.Text = programpasskey(2)
+            CCL_Passkey.PasswordChar = ""
         End If
 
         PasswordTimer.Enabled = True
@@ -282,8 +282,8 @@ Partial Public Class Home
     ''' Whatever the box holds becomes the BRIVIVIA passkey and is persisted straight away.
     ''' </summary>
     Private Sub Gradiant_button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gradiant_button17.Click
-        programpasskey(2) = BRIVIVIA_Passkey.Text
-        BRIVIVIA_Passkey.PasswordChar = ""
+        programpasskey(2) = CCL_Passkey.Text
+        CCL_Passkey.PasswordChar = ""
 
         PasswordTimer.Enabled = True
 
@@ -345,7 +345,7 @@ Partial Public Class Home
 
             view_passkeys.Visible = False
 
-            Panel_brivivia.Visible = False
+            Panel_ccl.Visible = False
             Panel_engineer.Visible = False
             Panel_manager.Visible = False
             Application_restorepasskeys.Visible = False
@@ -395,7 +395,7 @@ Partial Public Class Home
 
             view_passkeys.Visible = True
 
-            Panel_brivivia.Visible = False
+            Panel_ccl.Visible = False
             Panel_engineer.Visible = True
             Panel_manager.Visible = False
             Application_restorepasskeys.Visible = False
@@ -440,7 +440,7 @@ Partial Public Class Home
 
             view_passkeys.Visible = True
 
-            Panel_brivivia.Visible = False
+            Panel_ccl.Visible = False
             Panel_engineer.Visible = True
             Panel_manager.Visible = True
             Application_restorepasskeys.Visible = True
@@ -485,7 +485,7 @@ Partial Public Class Home
 
             view_passkeys.Visible = True
 
-            Panel_brivivia.Visible = True
+            Panel_ccl.Visible = True
             Panel_engineer.Visible = True
             Panel_manager.Visible = True
             Application_restorepasskeys.Visible = True
@@ -529,15 +529,15 @@ Partial Public Class Home
             Label61.Text = "Super User Access"
             cclsetup_serialnumber.ReadOnly = False
 
-            BRIVIVIA_returntoadvanced.Visible = True
+            CCL_returntoadvanced.Visible = True
             Me.superuser_label.Visible = True
         Else
             Label61.Text = "Full Access"
             cclsetup_serialnumber.ReadOnly = True
 
-            BRIVIVIA_returntoadvanced.Visible = False
+            CCL_returntoadvanced.Visible = False
             ' Without super user, the BRIVIVIA panel level is returned to 0 on every login.
-            brivivia_panel_level = 0
+            ccl_panel_level = 0
 
             Me.superuser_label.Visible = False
         End If
