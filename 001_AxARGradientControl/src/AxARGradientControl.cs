@@ -81,7 +81,7 @@ namespace AxARGradientControl
 			}
 			else
 			{
-				uint pColor = this.ocx.Color;
+				uint pColor = this.ocx.get_Color();
 				// The component reports colours as OLE colour values held in a uint, so they must
 				// be converted before use as a System.Drawing.Color.
 				return AxHost.GetColorFromOleColor(pColor);
@@ -96,7 +96,7 @@ namespace AxARGradientControl
 			}
 			else
 			{
-				ARGradientControl.BorderSt pStBorder = this.ocx.Border;
+				ARGradientControl.BorderSt pStBorder = this.ocx.get_Border();
 				return pStBorder;
 			}
 		}
@@ -109,7 +109,7 @@ namespace AxARGradientControl
 			}
 			else
 			{
-				ARGradientControl.Orientation iOrientation = this.ocx.Orientation;
+				ARGradientControl.Orientation iOrientation = this.ocx.get_Orientation();
 				return iOrientation;
 			}
 		}
@@ -122,7 +122,7 @@ namespace AxARGradientControl
 			}
 			else
 			{
-				bool pbMoveForm = this.ocx.MoveForm;
+				bool pbMoveForm = this.ocx.get_MoveForm();
 				return pbMoveForm;
 			}
 		}
@@ -135,7 +135,7 @@ namespace AxARGradientControl
 			}
 			else
 			{
-				uint pColor = this.ocx.FinColor;
+				uint pColor = this.ocx.get_FinColor();
 				return AxHost.GetColorFromOleColor(pColor);
 			}
 		}
@@ -176,7 +176,7 @@ namespace AxARGradientControl
 			}
 			else
 			{
-				VBRUN.AlignmentConstants pAlignment = this.ocx.Alignment;
+				VBRUN.AlignmentConstants pAlignment = this.ocx.get_Alignment();
 				return pAlignment;
 			}
 		}
@@ -189,7 +189,7 @@ namespace AxARGradientControl
 			}
 			else
 			{
-				string pbstrCaption = this.ocx.Caption;
+				string pbstrCaption = this.ocx.get_Caption();
 				return pbstrCaption;
 			}
 		}
@@ -202,7 +202,7 @@ namespace AxARGradientControl
 			}
 			else
 			{
-				stdole.StdFont pFont = this.ocx.Font;
+				stdole.StdFont pFont = this.ocx.get_Font();
 				// The component hands back an OLE font object; it is converted to a
 				// System.Drawing.Font before being returned.
 				return AxHost.GetFontFromIFont(pFont);
@@ -217,7 +217,7 @@ namespace AxARGradientControl
 			}
 			else
 			{
-				uint pColor = this.ocx.ForeColor;
+				uint pColor = this.ocx.get_ForeColor();
 				return AxHost.GetColorFromOleColor(pColor);
 			}
 		}
@@ -230,7 +230,7 @@ namespace AxARGradientControl
 			}
 			else
 			{
-				byte pbyGradientSteps = this.ocx.GradientSteps;
+				byte pbyGradientSteps = this.ocx.get_GradientSteps();
 				return pbyGradientSteps;
 			}
 		}
@@ -243,7 +243,7 @@ namespace AxARGradientControl
 			}
 			else
 			{
-				bool pbShowCaption = this.ocx.ShowCaption;
+				bool pbShowCaption = this.ocx.get_ShowCaption();
 				return pbShowCaption;
 			}
 		}
@@ -256,7 +256,7 @@ namespace AxARGradientControl
 			}
 			else
 			{
-				ARGradientControl.enARGRVerticalAlignment pVerticalAlignment = this.ocx.VerticalAlignment;
+				ARGradientControl.enARGRVerticalAlignment pVerticalAlignment = this.ocx.get_VerticalAlignment();
 				return pVerticalAlignment;
 			}
 		}

@@ -24,5 +24,28 @@ namespace PERCENTLib {
         public virtual extern void RedrawStatic();
         [DispId(0x31), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         public virtual extern void ShowPropertyPage();
+        // Events
+        /// <summary>
+        /// No managed bodies: the runtime routes each add and remove to
+        /// _DPercentEvents_EventProvider.
+        /// </summary>
+        [method: MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern event _DPercentEvents_ClickEventHandler Click;
+        [method: MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern event _DPercentEvents_DblClickEventHandler DblClick;
+        [method: MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern event _DPercentEvents_KeyDownEventHandler KeyDown;
+        [method: MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern event _DPercentEvents_KeyPressEventHandler KeyPress;
+        [method: MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern event _DPercentEvents_KeyUpEventHandler KeyUp;
+        [method: MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern event _DPercentEvents_MouseDownEventHandler MouseDown;
+        [method: MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern event _DPercentEvents_MouseMoveEventHandler MouseMove;
+        [method: MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern event _DPercentEvents_MouseUpEventHandler MouseUp;
+        [method: MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern event _DPercentEvents_ChangeEventHandler Change;
     }
 }

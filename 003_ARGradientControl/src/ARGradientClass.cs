@@ -128,5 +128,18 @@ namespace ARGradientControl
     [DispId(1745027091)]
     [MethodImpl(MethodImplOptions.InternalCall)]
     public virtual extern void set_VerticalAlignment([In, Out, MarshalAs(UnmanagedType.I4)] ref enARGRVerticalAlignment p0);
+
+    /// <summary>
+    /// Events have no managed bodies either: the runtime routes adding and removing a handler to
+    /// __ARGradient_EventProvider through __ARGradient_Event's ComEventInterface.
+    /// </summary>
+    [method: MethodImpl(MethodImplOptions.InternalCall)]
+    public virtual extern event __ARGradient_ClickEventHandler Click;
+    [method: MethodImpl(MethodImplOptions.InternalCall)]
+    public virtual extern event __ARGradient_MouseDownEventHandler MouseDown;
+    [method: MethodImpl(MethodImplOptions.InternalCall)]
+    public virtual extern event __ARGradient_MouseMoveEventHandler MouseMove;
+    [method: MethodImpl(MethodImplOptions.InternalCall)]
+    public virtual extern event __ARGradient_MouseUpEventHandler MouseUp;
   }
 }

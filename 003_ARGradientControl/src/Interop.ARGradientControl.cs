@@ -242,4 +242,139 @@ namespace ARGradientControl {
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         void set_VerticalAlignment([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.Out()] ref enARGRVerticalAlignment p0);
     }
+
+    /// <summary>
+    /// The class interface of the control: creating it creates ARGradientClass, and it carries
+    /// both the properties and the events.
+    /// </summary>
+    [System.Runtime.InteropServices.ComImport()]
+    [System.Runtime.InteropServices.Guid("1E63D81E-2A39-47F5-96A5-EB805A3C8E8D")]
+    [System.Runtime.InteropServices.CoClass(typeof(ARGradientClass))]
+    public interface ARGradient : _ARGradient, __ARGradient_Event {
+    }
+
+    /// <summary>
+    /// Managed events of the outgoing interface; the runtime hands adds and removes to the event
+    /// provider named here.
+    /// </summary>
+    [System.Runtime.InteropServices.ComEventInterface(typeof(__ARGradient), typeof(__ARGradient_EventProvider))]
+    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
+    [System.Runtime.InteropServices.ComVisible(false)]
+    public interface __ARGradient_Event {
+        
+        event __ARGradient_ClickEventHandler Click;
+        
+        event __ARGradient_MouseDownEventHandler MouseDown;
+        
+        event __ARGradient_MouseMoveEventHandler MouseMove;
+        
+        event __ARGradient_MouseUpEventHandler MouseUp;
+    }
+
+    /// <summary>
+    /// Each handler added gets its own sink, advised on the control's __ARGradient connection
+    /// point; removing the handler unadvises that sink by its cookie.
+    /// </summary>
+    internal sealed class __ARGradient_EventProvider : __ARGradient_Event, System.IDisposable {
+        
+        private System.Runtime.InteropServices.ComTypes.IConnectionPointContainer m_ConnectionPointContainer;
+
+        /// <summary>
+        /// Found on the first add, and kept until Dispose.
+        /// </summary>
+        private System.Runtime.InteropServices.ComTypes.IConnectionPoint m_ConnectionPoint;
+
+        private System.Collections.Generic.List<__ARGradient_SinkHelper> m_aEventSinkHelpers = new System.Collections.Generic.List<__ARGradient_SinkHelper>();
+
+        public __ARGradient_EventProvider(object pointContainer) {
+            this.m_ConnectionPointContainer = ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(pointContainer));
+        }
+
+        public event __ARGradient_ClickEventHandler Click {
+            add {
+                __ARGradient_SinkHelper sink = new __ARGradient_SinkHelper();
+                sink.m_ClickDelegate = value;
+                this.Advise(sink);
+            }
+            remove {
+                this.Unadvise(delegate(__ARGradient_SinkHelper sink) { return ((sink.m_ClickDelegate != null) && sink.m_ClickDelegate.Equals(value)); });
+            }
+        }
+
+        public event __ARGradient_MouseDownEventHandler MouseDown {
+            add {
+                __ARGradient_SinkHelper sink = new __ARGradient_SinkHelper();
+                sink.m_MouseDownDelegate = value;
+                this.Advise(sink);
+            }
+            remove {
+                this.Unadvise(delegate(__ARGradient_SinkHelper sink) { return ((sink.m_MouseDownDelegate != null) && sink.m_MouseDownDelegate.Equals(value)); });
+            }
+        }
+
+        public event __ARGradient_MouseMoveEventHandler MouseMove {
+            add {
+                __ARGradient_SinkHelper sink = new __ARGradient_SinkHelper();
+                sink.m_MouseMoveDelegate = value;
+                this.Advise(sink);
+            }
+            remove {
+                this.Unadvise(delegate(__ARGradient_SinkHelper sink) { return ((sink.m_MouseMoveDelegate != null) && sink.m_MouseMoveDelegate.Equals(value)); });
+            }
+        }
+
+        public event __ARGradient_MouseUpEventHandler MouseUp {
+            add {
+                __ARGradient_SinkHelper sink = new __ARGradient_SinkHelper();
+                sink.m_MouseUpDelegate = value;
+                this.Advise(sink);
+            }
+            remove {
+                this.Unadvise(delegate(__ARGradient_SinkHelper sink) { return ((sink.m_MouseUpDelegate != null) && sink.m_MouseUpDelegate.Equals(value)); });
+            }
+        }
+
+        /// <summary>
+        /// The delegate is set before Advise, so an event fired while connecting is not lost.
+        /// </summary>
+        private void Advise(__ARGradient_SinkHelper sink) {
+            lock (this) {
+                if ((this.m_ConnectionPoint == null)) {
+                    System.Guid riid = typeof(__ARGradient).GUID;
+                    this.m_ConnectionPointContainer.FindConnectionPoint(ref riid, out this.m_ConnectionPoint);
+                }
+                this.m_ConnectionPoint.Advise(sink, out sink.m_dwCookie);
+                this.m_aEventSinkHelpers.Add(sink);
+            }
+        }
+
+        /// <summary>
+        /// Unadvises the first sink that holds the handler; a handler never added is ignored.
+        /// </summary>
+        private void Unadvise(System.Predicate<__ARGradient_SinkHelper> holds) {
+            lock (this) {
+                int i = this.m_aEventSinkHelpers.FindIndex(holds);
+                if ((i >= 0)) {
+                    this.m_ConnectionPoint.Unadvise(this.m_aEventSinkHelpers[i].m_dwCookie);
+                    this.m_aEventSinkHelpers.RemoveAt(i);
+                }
+            }
+        }
+
+        /// <summary>
+        /// Called when the control is released: every sink still advised is unadvised.
+        /// </summary>
+        public void Dispose() {
+            lock (this) {
+                foreach (__ARGradient_SinkHelper sink in this.m_aEventSinkHelpers) {
+                    this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                }
+                this.m_aEventSinkHelpers.Clear();
+                if (((this.m_ConnectionPoint != null) && System.Runtime.InteropServices.Marshal.IsComObject(this.m_ConnectionPoint))) {
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                }
+                this.m_ConnectionPoint = null;
+            }
+        }
+    }
 }
