@@ -229,12 +229,12 @@ Partial Class Form5
         '
         'openhex
         '
-        Me.openhex.Filter = """hex files (*.hex)|*.hex|All files (*.*)|*.*"""
+        Me.openhex.Filter = "hex files (*.hex)|*.hex|All files (*.*)|*.*"
         '
         'openpro
         '
         Me.openpro.FileName = "OpenFileDialog1"
-        Me.openpro.Filter = "(*.pro)|*.pro|All files (*.*)|*.*"""
+        Me.openpro.Filter = "(*.pro)|*.pro|All files (*.*)|*.*"
         '
         'closeform
         '

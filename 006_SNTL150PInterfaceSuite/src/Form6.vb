@@ -22,7 +22,7 @@ Public Class Form6
     Private Sub mtf_browse_root_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mtf_browse_root.Click
         'This button is used to select the folder to view (original machine test reports)
         Dim x As DialogResult = mtf_browser.ShowDialog
-        If x = DialogResult.Abort Then
+        If x = DialogResult.Cancel Then
             Exit Sub
         End If
         My.Settings.mtf_view_path = mtf_browser.SelectedPath
@@ -89,7 +89,7 @@ Public Class Form6
     Private Sub mtf_save_root_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mtf_save_root.Click
         'This button is used to select the root saving directory
         Dim myresult As DialogResult = mtf_root.ShowDialog
-        If myresult = DialogResult.Abort Then
+        If myresult = DialogResult.Cancel Then
             Exit Sub
         End If
         My.Settings.mtf_save_path = mtf_root.SelectedPath

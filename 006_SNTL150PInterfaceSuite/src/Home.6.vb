@@ -35,7 +35,7 @@ Partial Public Class Home
             My.Settings.cl_vdc = custom_vdc.Checked
             My.Settings.cl_firmware = custom_firmware.Checked
             My.Settings.cl_dutid = custom_identification.Checked
-            My.Settings.logenabled = SLG_Enabled.Enabled
+            My.Settings.logenabled = SLG_Enabled.Checked
             My.Settings.scan_timer_value = ScanRateTime.Value
             My.Settings.msg_break_value = MessageBreakTime.Value
             My.Settings.nar_end = node_address_max.Value

@@ -188,8 +188,8 @@ Partial Public Class Home
             user_profile_boost = HOLDING_REGISTERS(11, 0)
             user_profile_boostinitiate = HOLDING_REGISTERS(12, 0)
             user_profile_boostextension = HOLDING_REGISTERS(13, 0)
-            user_profile_high = HOLDING_REGISTERS(14, 0)
-            user_profile_low = HOLDING_REGISTERS(15, 0)
+            user_profile_low = HOLDING_REGISTERS(14, 0)
+            user_profile_high = HOLDING_REGISTERS(15, 0)
             user_profile_cell = HOLDING_REGISTERS(16, 1)
             ' The current limit and the battery detect voltage are sent in tenths, so 5.5 becomes
             ' 55.

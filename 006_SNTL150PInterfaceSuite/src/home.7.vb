@@ -93,7 +93,7 @@ Partial Public Class Home
     End Sub
 
 
-    Private Sub UpdateFirmwareToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateFirmwareToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateFirmwareToolStripMenuItem.Click
         Call FirmwareUpload_Charger_Click(Me, e)
     End Sub
 
