@@ -1380,7 +1380,7 @@ Partial Class Form4
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
-        Me.OpenFileDialog1.Filter = "(*.pro)|*.pro|All files (*.*)|*.*"""
+        Me.OpenFileDialog1.Filter = "(*.pro)|*.pro|All files (*.*)|*.*"
         '
         'GroupBox6
         '

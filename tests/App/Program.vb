@@ -108,4 +108,12 @@ Public NotInheritable Class Program
             Return Run(Function() Global.SNTL150P_Interface_Suite.My.MyProject.Forms.Home)
         End Get
     End Property
+
+    ''' <summary>Logs in as a user does: types the code in the Settings panel and presses Log In.</summary>
+    Public Shared Sub LogIn(ByVal code As String)
+        Run(Sub()
+                Home.loginattemptcode.Text = code
+                Home.Application_login.PerformClick()
+            End Sub)
+    End Sub
 End Class
