@@ -704,7 +704,7 @@ Public Structure FLASHWINFO
     ''' value is clamped first: with a maximum of 100, 250 sets 100. This does no Invoke, unlike the
     ''' helpers above, so call it on the UI thread.
     ''' </summary>
-    Public Sub setnumericupdown_withinlimits(ByVal control As NumericUpDown, ByVal value As Integer)
+    Public Sub setnumericupdown_withinlimits(ByVal control As NumericUpDown, ByVal value As Decimal)
         ' sets a numeric up-down box to the specified value
         ' if it is within the limits of the control
         If value > control.Maximum Then

@@ -31,6 +31,11 @@ Partial Public Class Home
         circle_stop.Hide()
         Create_pi(zg1) 'create graph control for pie chart pwm
         draw_pi()
+        ' Mono puts a control whose window is made before its panel's into the panel's window only
+        ' if the control is visible when the panel's window is made. zg2 starts hidden, so it is
+        ' joined to its panel again here; otherwise the boost bars never show.
+        zg2.Parent = Nothing
+        zg2.Parent = ChargeHistoryPanel
         Create_charge_graph(zg2) 'create graph control for elapsed graph
         draw_charge_graph() 'redraw elapsed graph
         ChargerDashboard1.SendToBack()

@@ -70,8 +70,8 @@ Partial Public Class Home
         If MsgOut(1) > 28 Then
             registormultiplewrite_validate()
         End If
-        ' Only register reads that start at address 0 refresh HOLDING_REGISTERS; reads starting
-        ' elsewhere are validated but not stored.
+        ' Register reads (start address high byte 0) refresh HOLDING_REGISTERS; EEPROM reads
+        ' (high byte &HA5) go to EEPROM below.
         If MsgOut(1) = 3 And MsgOut(2) = 0 And messagereplystate Then
             UpdateRegisterRawDataOnRead_150P()
         End If

@@ -450,8 +450,9 @@ Partial Public Class Home
     Private Sub MainCommunications_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles MainCommunications.DoWork
         '-----------------------------------------------SDR SETUP-------------------------------------
         For i As Integer = 0 To 99
-            ' Each SDR flag marks one pending write. The flag is cleared only when the charger
-            ' replies, so an unanswered write is retried on the next run of this worker.
+            ' Each SDR flag marks one pending request. The flag is cleared when the reply is
+            ' good, so an unanswered read is retried on the next run of this worker; a write
+            ' counts as done unless its 6-byte echo differs (registormultiplewrite_validate).
             If SDR(i) Then
                 Thread.Sleep(sleep_between_messages)
                 SDR_Set_150P(i)

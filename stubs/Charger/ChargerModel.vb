@@ -215,10 +215,17 @@ Public Class ChargerModel
         boostInitiateSeconds = 0
     End Sub
 
-    ''' <summary>Newest boost cycle first at 29, older ones move up to 43.</summary>
+    ''' <summary>
+    ''' Oldest boost cycle at 29, newest last, as the program's chart reads them (oldest on the
+    ''' left): the first erased slot (FF) takes it; with all 15 full, the rest move down one.
+    ''' </summary>
     Private Sub RecordBoostCycle()
-        Array.Copy(Eeprom, 29, Eeprom, 30, 14)
-        Eeprom(29) = CByte(Math.Min(254, Math.Round(boostCycleSeconds / 600)))
+        Dim slot = Array.IndexOf(Eeprom, CByte(&HFF), 29, 15)
+        If slot < 0 Then
+            Array.Copy(Eeprom, 30, Eeprom, 29, 14)
+            slot = 43
+        End If
+        Eeprom(slot) = CByte(Math.Min(254, Math.Round(boostCycleSeconds / 600)))
     End Sub
 
     ''' <summary>Moves the charger on by some seconds of running time.</summary>

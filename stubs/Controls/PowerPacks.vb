@@ -1,5 +1,8 @@
 ' Stand-in for the Visual Basic PowerPacks shapes (Microsoft.VisualBasic.PowerPacks): a
-' ShapeContainer control that paints the rectangle shapes given to it.
+' ShapeContainer that paints the rectangle shapes given to it. The real container covers its
+' parent but hides nothing behind it; Mono has no such see-through control, so this one stays out
+' of sight and paints its shapes on its parent's background instead, under the parent's controls.
+' Otherwise a form-sized container hides every panel sent behind it (Home's dashboard).
 Namespace Microsoft.VisualBasic.PowerPacks
     Public Enum FillStyle
         Transparent = 0
@@ -53,12 +56,25 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Inherits Control
 
         Public ReadOnly Property Shapes As New ShapeCollection
+        Private painted As Control
 
-        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-            MyBase.OnPaint(e)
+        Public Sub New()
+            Visible = False
+        End Sub
+
+        Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If painted IsNot Nothing Then RemoveHandler painted.Paint, AddressOf PaintOnParent
+            painted = Parent
+            If painted IsNot Nothing Then AddHandler painted.Paint, AddressOf PaintOnParent
+        End Sub
+
+        Private Sub PaintOnParent(ByVal sender As Object, ByVal e As PaintEventArgs)
+            e.Graphics.TranslateTransform(Left, Top)
             For Each s As Shape In Shapes
                 s.Paint(e.Graphics)
             Next
+            e.Graphics.TranslateTransform(-Left, -Top)
         End Sub
     End Class
 End Namespace

@@ -108,4 +108,43 @@ Public NotInheritable Class Program
             Return Run(Function() Global.SNTL150P_Interface_Suite.My.MyProject.Forms.Home)
         End Get
     End Property
+
+    ''' <summary>
+    ''' Sends one frame to the stand-in charger straight over its line (CHARGER_PORT), framed as the
+    ''' program frames its requests, checks that the reply echoes the 6-byte header and returns the
+    ''' data bytes after it: what the charger holds, seen without the program. Only while the
+    ''' program sends nothing (before it connects, or paused and idle). A reply lost to the last
+    ''' round of an earlier test's Home, still finishing on the line, is asked for again.
+    ''' </summary>
+    Public Shared Function Charger(ByVal frame As Byte(), Optional ByVal dataBytes As Integer = 0) As Byte()
+        Dim port As String = If(Environment.GetEnvironmentVariable("CHARGER_PORT"), "/dev/ttyUSB0")
+        Dim reply(5 + dataBytes) As Byte
+        For attempt As Integer = 1 To 3
+            Using line As New IO.Ports.SerialPort(port, 1200)
+                line.ReadTimeout = 1000
+                line.Open()
+                line.DiscardInBuffer()
+                line.Write(frame, 0, frame.Length)
+                Try
+                    For i As Integer = 0 To reply.Length - 1
+                        reply(i) = CByte(line.ReadByte())
+                    Next
+                    If reply.Take(6).SequenceEqual(frame.Take(6)) Then Exit For
+                Catch ex As TimeoutException When attempt < 3
+                End Try
+            End Using
+            Threading.Thread.Sleep(1000)
+        Next
+        Assert.Equal(frame.Take(6), reply.Take(6))
+        Return reply.Skip(6).ToArray()
+    End Function
+
+    ''' <summary>Pauses the connected program (Communication panel, Pause) and waits until it is idle.</summary>
+    Public Shared Sub PauseAndWait()
+        Run(Sub()
+                Home.Panel_Communication.PerformClick()
+                Home.Communication_Pause.PerformClick()
+            End Sub)
+        Assert.True(WaitFor(Function() Home.program_paused AndAlso Not Home.MainCommunications.IsBusy))
+    End Sub
 End Class
