@@ -486,7 +486,7 @@ Public Structure FLASHWINFO
 
             MsgOutLength = 1 * 2 + 6
 
-            CompMsgOut(6) = &HFF           ' first part of 2 byte spare
+            CompMsgOut(6) = EEPROM(211)    ' batch number part 2 (sdr 71), sent back as read
             CompMsgOut(7) = user_master_slave_status
 
         End If
@@ -704,7 +704,7 @@ Public Structure FLASHWINFO
     ''' value is clamped first: with a maximum of 100, 250 sets 100. This does no Invoke, unlike the
     ''' helpers above, so call it on the UI thread.
     ''' </summary>
-    Public Sub setnumericupdown_withinlimits(ByVal control As NumericUpDown, ByVal value As Integer)
+    Public Sub setnumericupdown_withinlimits(ByVal control As NumericUpDown, ByVal value As Decimal)
         ' sets a numeric up-down box to the specified value
         ' if it is within the limits of the control
         If value > control.Maximum Then
