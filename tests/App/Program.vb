@@ -11,6 +11,7 @@ Imports System.Threading
 ''' </summary>
 Public NotInheritable Class Program
     Private Shared ReadOnly marshal As Control
+    Private Shared starts As Integer
 
     Shared Sub New()
         ' The thread uses locals only: touching this class's fields would wait for this constructor.
@@ -59,7 +60,17 @@ Public NotInheritable Class Program
             File.Copy(Path.Combine(Path.GetDirectoryName(GetType(Program).Assembly.Location), name), Path.Combine(folder, name))
         Next
         If prepare IsNot Nothing Then prepare(folder)
+        ' A Home from an earlier start that is still connected polls the line every scan tick and
+        ' would read the replies meant for the new one: its polling is stopped between two exchanges.
+        WaitFor(Function()
+                    For Each old In Application.OpenForms.OfType(Of Home)().ToArray()
+                        If old.MainCommunications.IsBusy Then Return False
+                        old.program_state = 0
+                    Next
+                    Return True
+                End Function)
         Run(Sub()
+                starts += 1
                 Global.SNTL150P_Interface_Suite.My.MyProject.Forms.Home = Nothing
                 Directory.SetCurrentDirectory(folder)
                 Dim app As New Global.SNTL150P_Interface_Suite.My.MyApplication()
@@ -71,12 +82,16 @@ Public NotInheritable Class Program
 
     ''' <summary>
     ''' Answers the next modal dialog (a message box, a file or folder dialog) with the given result,
-    ''' as a user would, and returns the text of the form that was answered.
+    ''' as a user would, and returns the text of the form that was answered. A dialog that never
+    ''' came as a modal form (under Mono, Form6's folder dialog) is no longer awaited after the next
+    ''' start, so it can't answer a later test's dialog.
     ''' </summary>
     Public Shared Function Answer(ByVal result As DialogResult) As Func(Of String)
         Dim answered As String = Nothing
+        Dim startedAt As Integer = starts
         Dim watch As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler watch.Tick, Sub()
+                                   If starts <> startedAt Then watch.Stop() : Return
                                    For Each open As Form In Application.OpenForms
                                        If open.Modal Then
                                            watch.Stop()
@@ -108,4 +123,12 @@ Public NotInheritable Class Program
             Return Run(Function() Global.SNTL150P_Interface_Suite.My.MyProject.Forms.Home)
         End Get
     End Property
+
+    ''' <summary>Logs in as a user does: the passkey typed in the Settings panel, then Log In.</summary>
+    Public Shared Sub Login(ByVal passkey As String)
+        Run(Sub()
+                Home.loginattemptcode.Text = passkey
+                Home.Application_login.PerformClick()
+            End Sub)
+    End Sub
 End Class
