@@ -486,7 +486,7 @@ Public Structure FLASHWINFO
 
             MsgOutLength = 1 * 2 + 6
 
-            CompMsgOut(6) = &HFF           ' first part of 2 byte spare
+            CompMsgOut(6) = EEPROM(211)    ' batch number part 2 (sdr 71), sent back as read
             CompMsgOut(7) = user_master_slave_status
 
         End If

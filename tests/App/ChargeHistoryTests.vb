@@ -6,7 +6,7 @@ Public Class ChargeHistoryTests
         Program.Start()
         Dim home = Program.Home
         Program.Run(Sub()
-                        home.loginattemptcode.Text = Global.SNTL150P_Interface_Suite.My.MySettingsProperty.Settings.passkey2
+                        home.loginattemptcode.Text = Settings.passkey2
                         home.Application_login.PerformClick()
                     End Sub)
         Program.Connect()

@@ -1,6 +1,4 @@
 Public Class ManufacturingTests
-    Private Shared ReadOnly settings As Global.SNTL150P_Interface_Suite.My.MySettings = Global.SNTL150P_Interface_Suite.My.MySettingsProperty.Settings
-
     ''' <summary>
     ''' Opens Form6 as a super user does: CCL Setup panel, Switch to Advanced, Manufacturing. The
     ''' button only answers a click while it is shown.

@@ -1,6 +1,4 @@
 Public Class SetupEditorTests
-    Private Shared ReadOnly settings As Global.SNTL150P_Interface_Suite.My.MySettings = Global.SNTL150P_Interface_Suite.My.MySettingsProperty.Settings
-
     ''' <summary>Opens the setup editor as a manager does: Charger Profile panel, Edit Setup Profiles.</summary>
     Private Shared Function OpenEditor() As Form4
         Program.LogIn(settings.passkey2)
