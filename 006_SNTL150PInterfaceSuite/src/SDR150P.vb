@@ -194,10 +194,9 @@ Public Class SDR150P
         Home.SDR(68) = True ' Write Extended Unit ID
         Home.SDR(69) = True ' Write Extended Unit ID
         Home.SDR(70) = True ' Write EQ Settings
-        Home.SDR(71) = True ' Write batch number upper bytes
-        ' Must equal the number of flags set above (12). Otherwise the full-setup count from
+        ' Must equal the number of flags set above (11). Otherwise the full-setup count from
         ' SDR_150P_CheckFullSetupStatus never reaches this maximum or goes past it.
-        Home.write_all_settings_maximum = 12
+        Home.write_all_settings_maximum = 11
     End Sub
     Public Sub SDR_150P_Erase_eeprom()
         Home.SDR(93) = True
@@ -208,7 +207,7 @@ Public Class SDR150P
     End Sub
     ''' <summary>
     ''' Counts finished full-setup steps. The tally starts at write_all_settings_maximum and drops
-    ''' by one for each flag still set. With 12 queued and 3 still pending, it returns 9. The flag
+    ''' by one for each flag still set. With 11 queued and 3 still pending, it returns 8. The flag
     ''' list here must match SDR_150P_Fullsetup.
     ''' </summary>
     Public Function SDR_150P_CheckFullSetupStatus() As Integer
@@ -224,7 +223,6 @@ Public Class SDR150P
         If Home.SDR(68) Then tally -= 1 ' Write Extended Unit ID
         If Home.SDR(69) Then tally -= 1 ' Write Extended Unit ID
         If Home.SDR(70) Then tally -= 1 ' Write EQ Settings
-        If Home.SDR(71) Then tally -= 1 ' Write batch number upper bytes
         Return tally
     End Function
 End Class

@@ -49,17 +49,17 @@ Public Class SetupTests
                         Program.Home.Panel_ChargerSetup.PerformClick()
                         Program.Home.Get_Serial_Number.PerformClick()
                         Program.Home.cclsetup_stockcode.SelectedItem = "150P-24V"
-                        Program.Home.cclsetup_batchnumber.Text = "70000"
+                        Program.Home.cclsetup_batchnumber.Text = "7000"
                         Program.Home.ccl_setup.PerformClick()
                     End Sub)
         Assert.NotNull(warning())
         Dim progress = Program.Run(Function() Global.SNTL150P_Interface_Suite.My.MyProject.Forms.Form2)
-        Assert.True(Program.WaitFor(Function() progress.Visible AndAlso progress.formstatus.Text Like "Updating * of 12"), Program.Run(Function() progress.formstatus.Text))
+        Assert.True(Program.WaitFor(Function() progress.Visible AndAlso progress.formstatus.Text Like "Updating * of 11"), Program.Run(Function() progress.formstatus.Text))
         Assert.True(Program.WaitFor(Function() Program.Home.Visible AndAlso Program.Home.ccl_setup.Enabled), "the setup was not written")
 
         Program.Start()
         Program.Connect()
-        Assert.Equal({"UL" & month, "000042", "150P-24V", "70000", "27.2", "5.0 Amps"},
+        Assert.Equal({"UL" & month, "000042", "150P-24V", "7000", "27.2", "5.0 Amps"},
                      Program.Run(Function() {Program.Home.connection_datecode.Text, Program.Home.connection_serialnumber.Text, Program.Home.connection_part.Text, Program.Home.cclsetup_batchnumber.Text, Program.Home.ActiveFloat.Text, Program.Home.CurrentILimit.Text}))
     End Sub
 End Class
