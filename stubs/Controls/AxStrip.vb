@@ -11,7 +11,9 @@ Namespace AxSTRIPLib
         Inherits StandIns.OcxStandIn
 
         Private Shared ReadOnly ChannelColours As Color() = {Color.Yellow, Color.Cyan, Color.Magenta, Color.White}
-        Private ReadOnly channels As New Dictionary(Of Integer, List(Of PointF))
+        ' Points are kept in Double: x is an OLE date (about 46000 days), which a Single only
+        ' resolves to some minutes.
+        Private ReadOnly channels As New Dictionary(Of Integer, List(Of KeyValuePair(Of Double, Double)))
         Private span As Double = 1
 
         Public Event CursorChange As _DStripEvents_CursorChangeEventHandler
@@ -30,9 +32,9 @@ Namespace AxSTRIPLib
         End Property
 
         Public Sub AddXY(ByVal channel As Integer, ByVal x As Double, ByVal y As Double)
-            If Not channels.ContainsKey(channel) Then channels(channel) = New List(Of PointF)
-            Dim points As List(Of PointF) = channels(channel)
-            points.Add(New PointF(CSng(x), CSng(y)))
+            If Not channels.ContainsKey(channel) Then channels(channel) = New List(Of KeyValuePair(Of Double, Double))
+            Dim points As List(Of KeyValuePair(Of Double, Double)) = channels(channel)
+            points.Add(New KeyValuePair(Of Double, Double)(x, y))
             If points.Count > MaxBufferSize Then points.RemoveRange(0, points.Count - MaxBufferSize)
             Invalidate()
         End Sub
@@ -45,18 +47,18 @@ Namespace AxSTRIPLib
         ''' <summary>The y of the channel's point nearest the cursor, 0 when it has none.</summary>
         Public Function CursorValue(ByVal channel As Integer) As Double
             If Not channels.ContainsKey(channel) OrElse channels(channel).Count = 0 Then Return 0
-            Dim nearest As PointF = channels(channel)(0)
-            For Each p As PointF In channels(channel)
-                If Math.Abs(p.X - _CursorX) < Math.Abs(nearest.X - _CursorX) Then nearest = p
+            Dim nearest As KeyValuePair(Of Double, Double) = channels(channel)(0)
+            For Each p As KeyValuePair(Of Double, Double) In channels(channel)
+                If Math.Abs(p.Key - _CursorX) < Math.Abs(nearest.Key - _CursorX) Then nearest = p
             Next
-            Return nearest.Y
+            Return nearest.Value
         End Function
 
         Private ReadOnly Property LastX As Double
             Get
                 Dim last As Double = 0
-                For Each points As List(Of PointF) In channels.Values
-                    If points.Count > 0 Then last = Math.Max(last, points(points.Count - 1).X)
+                For Each points As List(Of KeyValuePair(Of Double, Double)) In channels.Values
+                    If points.Count > 0 Then last = Math.Max(last, points(points.Count - 1).Key)
                 Next
                 Return last
             End Get
@@ -64,14 +66,14 @@ Namespace AxSTRIPLib
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             Dim right As Double = LastX
-            For Each channel As KeyValuePair(Of Integer, List(Of PointF)) In channels
+            For Each channel As KeyValuePair(Of Integer, List(Of KeyValuePair(Of Double, Double))) In channels
                 Dim top As Double = 1
-                For Each p As PointF In channel.Value
-                    top = Math.Max(top, p.Y)
+                For Each p As KeyValuePair(Of Double, Double) In channel.Value
+                    top = Math.Max(top, p.Value)
                 Next
                 Dim screen As New List(Of PointF)
-                For Each p As PointF In channel.Value
-                    If p.X >= right - span Then screen.Add(New PointF(CSng(Width * (1 - (right - p.X) / span)), CSng((Height - 2) * (1 - p.Y / top) + 1)))
+                For Each p As KeyValuePair(Of Double, Double) In channel.Value
+                    If p.Key >= right - span Then screen.Add(New PointF(CSng((Width - 1) * (1 - (right - p.Key) / span)), CSng((Height - 2) * (1 - p.Value / top) + 1)))
                 Next
                 If screen.Count > 1 Then e.Graphics.DrawLines(New Pen(ChannelColours(channel.Key Mod ChannelColours.Length)), screen.ToArray)
             Next

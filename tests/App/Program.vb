@@ -108,4 +108,17 @@ Public NotInheritable Class Program
             Return Run(Function() Global.SNTL150P_Interface_Suite.My.MyProject.Forms.Home)
         End Get
     End Property
+
+    ''' <summary>
+    ''' Presses Disconnect on the Communication panel between two exchanges. Closing the port while
+    ''' a reply is on its way leaves that reply on the line, where it spoils the next scan.
+    ''' </summary>
+    Public Shared Sub Disconnect()
+        Run(Sub() Home.Panel_Communication.PerformClick())
+        Assert.True(WaitFor(Function()
+                                If Home.MainCommunications.IsBusy Then Return False
+                                Home.Communication_Disconnect.PerformClick()
+                                Return True
+                            End Function))
+    End Sub
 End Class
