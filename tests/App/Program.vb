@@ -170,4 +170,17 @@ Public NotInheritable Class Program
             End Sub)
         Assert.True(WaitFor(Function() Home.program_paused AndAlso Not Home.MainCommunications.IsBusy))
     End Sub
+
+    ''' <summary>
+    ''' Presses Disconnect on the Communication panel between two exchanges. Closing the port while
+    ''' a reply is on its way leaves that reply on the line, where it spoils the next scan.
+    ''' </summary>
+    Public Shared Sub Disconnect()
+        Run(Sub() Home.Panel_Communication.PerformClick())
+        Assert.True(WaitFor(Function()
+                                If Home.MainCommunications.IsBusy Then Return False
+                                Home.Communication_Disconnect.PerformClick()
+                                Return True
+                            End Function))
+    End Sub
 End Class
