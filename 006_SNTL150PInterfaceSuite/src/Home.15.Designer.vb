@@ -856,7 +856,6 @@ Partial Class Home
         Me.eepromdata.Name = "eepromdata"
         Me.eepromdata.ReadOnly = True
         Me.eepromdata.RowHeadersVisible = False
-        Me.eepromdata.ScrollBars = System.Windows.Forms.ScrollBars.None
         Me.eepromdata.Size = New System.Drawing.Size(363, 288)
         Me.eepromdata.TabIndex = 325
         '
@@ -900,7 +899,6 @@ Partial Class Home
         Me.registerdata.Name = "registerdata"
         Me.registerdata.ReadOnly = True
         Me.registerdata.RowHeadersVisible = False
-        Me.registerdata.ScrollBars = System.Windows.Forms.ScrollBars.None
         Me.registerdata.Size = New System.Drawing.Size(363, 288)
         Me.registerdata.TabIndex = 324
         '

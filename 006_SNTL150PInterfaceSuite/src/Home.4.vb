@@ -115,7 +115,7 @@ Partial Public Class Home
         '
         'OpenFileDialog2
         '
-        Me.OpenFileDialog2.Filter = """txt files (*.txt)|*.txt|All files (*.*)|*.*"""
+        Me.OpenFileDialog2.Filter = "txt files (*.txt)|*.txt|All files (*.*)|*.*"
         '
         'LoadChartWorker
         '

@@ -508,6 +508,7 @@ Partial Public Class Home
     ''' </summary>
     Private Sub Device_Disconnect()
         program_state = 0
+        program_paused = False
         port_close()
         _functions.Clear_Serial_Data_Requests()
 

@@ -5,10 +5,7 @@ Public Class ChargeHistoryTests
     Public Sub ChargeHistory_RefreshShowsAndResetClearsTheChargersCounters()
         Program.Start()
         Dim home = Program.Home
-        Program.Run(Sub()
-                        home.loginattemptcode.Text = Settings.passkey2
-                        home.Application_login.PerformClick()
-                    End Sub)
+        Program.LogIn(Settings.passkey2)
         Program.Connect()
         Program.PauseAndWait()
         Dim boosts = Program.Charger({100, 3, &HA5, 29, 0, 8}, 16).Take(15).ToArray()

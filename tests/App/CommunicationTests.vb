@@ -28,5 +28,11 @@ Public Class CommunicationTests
         Threading.Thread.Sleep(1000)
         Assert.Equal(New Object() {sent, "Disconnected", True, False},
                      Program.Run(Function() New Object() {home.SEND.Text, home.Messagebox_ConnectionStatus.Text, home.ScanNetwork.Visible, home.ChargerDashboard1.Visible}))
+
+        ' A disconnect while paused leaves the next connection free to poll.
+        Program.Connect()
+        Program.PauseAndWait()
+        Program.Disconnect()
+        Program.Connect()
     End Sub
 End Class

@@ -3,10 +3,7 @@ Public Class RawDataTests
     Public Sub RawDataGrids_FilledOnConnect_ScrollButtonsSetTheFirstRowShown()
         Program.Start()
         Dim home = Program.Home
-        Program.Run(Sub()
-                        home.loginattemptcode.Text = "PASSKEY3_PLACEHOLDER"
-                        home.Application_login.PerformClick()
-                    End Sub)
+        Program.LogIn(Settings.passkey3)
         Program.Connect()
         Try
             Program.Run(Sub() home.Panel_SerialData.PerformClick())
