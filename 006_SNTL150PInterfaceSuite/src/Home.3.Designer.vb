@@ -405,7 +405,7 @@ Partial Class Home
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.Filter = """hex files (*.hex)|*.hex|All files (*.*)|*.*"""
+        Me.OpenFileDialog1.Filter = "hex files (*.hex)|*.hex|All files (*.*)|*.*"
         '
         'Button10
         '

@@ -588,10 +588,11 @@ Partial Public Class Home
     Private Sub VCM_Stop_Click(sender As System.Object, e As System.EventArgs) Handles VCM_Stop.Click
         If program_state > 0 And program_paused = False Then
 
-            ' The state-0 command is issued before pc_voltage_control is cleared, so the flag is
-            ' still set when that command goes out.
+            ' The remote-mode write still queued from the last update is dropped: sent after the
+            ' state-0 command it would put the charger back under PC voltage control.
             user_new_charger_state = 0
             _150P.SDR_150P_New_Charger_State()
+            SDR(92) = False
             pc_voltage_control = False
         End If
     End Sub

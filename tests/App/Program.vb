@@ -108,4 +108,121 @@ Public NotInheritable Class Program
             Return Run(Function() Global.SNTL150P_Interface_Suite.My.MyProject.Forms.Home)
         End Get
     End Property
+
+    ''' <summary>Logs in as a user does: the passkey typed in the Settings panel, then Log In.</summary>
+    Public Shared Sub Login(ByVal passkey As String)
+        Run(Sub()
+                Home.loginattemptcode.Text = passkey
+                Home.Application_login.PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Chooses a file in the next file dialog as a user does: types its full path into the
+    ''' dialog's file-name box and presses Open.
+    ''' </summary>
+    Public Shared Sub ChooseFile(ByVal file As String)
+        Dim watch As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler watch.Tick, Sub()
+                                   For Each open As Form In Application.OpenForms
+                                       If Not open.Modal Then Continue For
+                                       Dim parts = Descendants(open).ToArray()
+                                       Dim name = parts.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                                       Dim button = parts.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open")
+                                       If name Is Nothing OrElse button Is Nothing Then Continue For
+                                       watch.Stop()
+                                       name.Text = file
+                                       button.PerformClick()
+                                       Exit For
+                                   Next
+                               End Sub
+        Run(Sub() watch.Start())
+    End Sub
+
+    Private Shared Iterator Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
+        For Each child As Control In parent.Controls
+            Yield child
+            For Each inner In Descendants(child)
+                Yield inner
+            Next
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Starts the program again (Start) once the Home running now has gone quiet on the line: its
+    ''' scan timer is stopped and the exchanges in progress are finished. Until then the old Home,
+    ''' which keeps its port open, can read a reply meant for the new one.
+    ''' </summary>
+    Public Shared Function StartAgain() As String
+        Dim old As Home = Run(Function() Global.SNTL150P_Interface_Suite.My.MyProject.Forms.m_Home)
+        If old IsNot Nothing Then
+            Run(Sub() old.ScanTimer.Stop())
+            WaitFor(Function() Not (old.MainCommunications.IsBusy OrElse old.InitialConnections.IsBusy OrElse old.ISP.IsBusy))
+        End If
+        Return Start()
+    End Function
+
+    ''' <summary>
+    ''' Keeps what the stand-in charger stores across a test that changes it: its settings
+    ''' (registers 10-23) and EEPROM are read over the line now, before Connect, and written back
+    ''' on Dispose, once the program has started again (StartAgain). The charger is then sent to
+    ''' state 0, from which it starts again as after power-on.
+    ''' </summary>
+    Public Shared Function KeepCharger() As IDisposable
+        Return New ChargerMemory()
+    End Function
+
+    Private NotInheritable Class ChargerMemory
+        Implements IDisposable
+        Private ReadOnly registers(27) As Byte
+        Private ReadOnly eeprom(255) As Byte
+
+        Public Sub New()
+            Using line = OpenLine()
+                Array.Copy(Exchange(line, {100, 3, 0, 10, 0, 14}, 34), 6, registers, 0, 28)
+                For at = 0 To 240 Step 16
+                    Array.Copy(Exchange(line, {100, 3, &HA5, CByte(at), 0, 8}, 22), 6, eeprom, at, 16)
+                Next
+            End Using
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            StartAgain()
+            Using line = OpenLine()
+                Exchange(line, New Byte() {100, &H10, 0, 10, 0, 14}.Concat(registers).ToArray(), 6)
+                Exchange(line, New Byte() {100, &H10, 0, 24, 0, 2, &H55, 0, 0, 0}, 6)
+                ' An EEPROM write names its first address in the function byte (above 28).
+                Dim at = 29
+                Do While at < 256
+                    Dim count = Math.Min(16, 256 - at)
+                    If count Mod 2 = 1 Then at -= 1 : count += 1
+                    Exchange(line, New Byte() {100, CByte(at), 0, 0, 0, CByte(count \ 2)}.Concat(eeprom.Skip(at).Take(count)).ToArray(), 6)
+                    at += count
+                Loop
+            End Using
+        End Sub
+
+        Private Shared Function OpenLine() As IO.Ports.SerialPort
+            Dim line As New IO.Ports.SerialPort(If(Environment.GetEnvironmentVariable("CHARGER_PORT"), "/dev/ttyUSB0"), 1200) With {.ReadTimeout = 300}
+            line.Open()
+            Return line
+        End Function
+
+        ''' <summary>Sends a frame until a reply of the given length echoing its header comes back.</summary>
+        Private Shared Function Exchange(ByVal line As IO.Ports.SerialPort, ByVal frame As Byte(), ByVal length As Integer) As Byte()
+            For attempt = 1 To 10
+                line.DiscardInBuffer()
+                line.Write(frame, 0, frame.Length)
+                Dim reply As New List(Of Byte)
+                Try
+                    Do While reply.Count < length
+                        reply.Add(CByte(line.ReadByte()))
+                    Loop
+                Catch ex As TimeoutException
+                End Try
+                If reply.Count = length AndAlso reply.Take(4).SequenceEqual(frame.Take(4)) Then Return reply.ToArray()
+            Next
+            Throw New IOException("the charger did not answer " & String.Join(" ", frame.Take(6)))
+        End Function
+    End Class
 End Class
