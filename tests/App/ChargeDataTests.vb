@@ -1,22 +1,4 @@
 Public Class ChargeDataTests
-    ''' <summary>
-    ''' Presses the Open button of the next file dialog. A Mono file dialog closed any other way
-    ''' (as Program.Answer does) returns Cancel.
-    ''' </summary>
-    Private Shared Sub PressOpen()
-        Dim watch As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler watch.Tick, Sub()
-                                   For Each open As Form In Application.OpenForms
-                                       If open.Modal Then
-                                           watch.Stop()
-                                           open.AcceptButton.PerformClick()
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        Program.Run(Sub() watch.Start())
-    End Sub
-
     <Fact>
     Public Sub LoadFile_ReplaysTheProgramsOwnSerialLog_CloseClearsIt()
         Dim folder = Program.Start()
@@ -43,7 +25,7 @@ Public Class ChargeDataTests
                         home.Panel_ChargeData.PerformClick()
                         home.OpenFileDialog2.FileName = log
                     End Sub)
-        PressOpen()
+        Program.Answer(DialogResult.OK)
         Program.Run(Sub() home.ChargeData_Load.PerformClick())
         Assert.True(Program.WaitFor(Function() home.ChargeData_Close.Enabled))
         ' Volts (channel 0) and state (channel 3) of the first point are those of the first read.

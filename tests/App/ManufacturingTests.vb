@@ -26,7 +26,7 @@ Public Class ManufacturingTests
                         manufacturing.mtf_save_root.PerformClick()
                         manufacturing.form_close.PerformClick()
                     End Sub)
-        Assert.NotNull(answered())
+        Assert.Single(answered())
         Assert.Equal(folder, settings.mtf_save_path)
     End Sub
 

@@ -41,7 +41,7 @@ Public Class ProfileTests
                         Program.Home.CustomProfileBoost.Value = 28.8D
                         Program.Home.CustomProfile_Save.PerformClick()
                     End Sub)
-        Assert.Equal("Invalid Profile", answered())
+        Assert.Equal({"Invalid Profile"}, answered())
         Assert.Empty(File.ReadAllLines(Path.Combine(folder, "CustomProfiles.txt")))
         Assert.Equal(2, ProfileNames().Length)
     End Sub

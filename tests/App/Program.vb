@@ -60,15 +60,13 @@ Public NotInheritable Class Program
             File.Copy(Path.Combine(Path.GetDirectoryName(GetType(Program).Assembly.Location), name), Path.Combine(folder, name))
         Next
         If prepare IsNot Nothing Then prepare(folder)
-        ' A Home from an earlier start that is still connected polls the line every scan tick and
-        ' would read the replies meant for the new one: its polling is stopped between two exchanges.
-        WaitFor(Function()
-                    For Each old In Application.OpenForms.OfType(Of Home)().ToArray()
-                        If old.MainCommunications.IsBusy Then Return False
-                        old.program_state = 0
-                    Next
-                    Return True
-                End Function)
+        ' A Home from an earlier start keeps its port open: its polling is stopped and its exchanges
+        ' in progress finished first, or it would read the replies meant for the new one.
+        Dim old As Home = Run(Function() Global.SNTL150P_Interface_Suite.My.MyProject.Forms.m_Home)
+        If old IsNot Nothing Then
+            Run(Sub() old.ScanTimer.Stop())
+            WaitFor(Function() Not (old.MainCommunications.IsBusy OrElse old.InitialConnections.IsBusy OrElse old.ISP.IsBusy))
+        End If
         Run(Sub()
                 starts += 1
                 Global.SNTL150P_Interface_Suite.My.MyProject.Forms.Home = Nothing
@@ -81,28 +79,34 @@ Public NotInheritable Class Program
     End Function
 
     ''' <summary>
-    ''' Answers the next modal dialog (a message box, a file or folder dialog) with the given result,
-    ''' as a user would, and returns the text of the form that was answered. A dialog that never
-    ''' came as a modal form (under Mono, Form6's folder dialog) is no longer awaited after the next
-    ''' start, so it can't answer a later test's dialog.
+    ''' Answers the next modal dialogs (message boxes, file or folder dialogs) in turn with the given
+    ''' results, as a user would: OK presses the dialog's default button, since under Mono a file
+    ''' dialog returns OK only through its Open/Save button. Returns the titles of the dialogs
+    ''' answered so far. Dialogs not come by the next start are no longer awaited, so they can't be
+    ''' answered in a later test.
     ''' </summary>
-    Public Shared Function Answer(ByVal result As DialogResult) As Func(Of String)
-        Dim answered As String = Nothing
+    Public Shared Function Answer(ByVal ParamArray results As DialogResult()) As Func(Of String())
+        Dim answered As New List(Of Form)
         Dim startedAt As Integer = starts
         Dim watch As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler watch.Tick, Sub()
                                    If starts <> startedAt Then watch.Stop() : Return
                                    For Each open As Form In Application.OpenForms
-                                       If open.Modal Then
-                                           watch.Stop()
-                                           answered = open.Text
-                                           open.DialogResult = result
+                                       If open.Modal AndAlso Not answered.Contains(open) Then
+                                           Dim result = results(answered.Count)
+                                           answered.Add(open)
+                                           If answered.Count = results.Length Then watch.Stop()
+                                           If result = DialogResult.OK AndAlso open.AcceptButton IsNot Nothing Then
+                                               open.AcceptButton.PerformClick()
+                                           Else
+                                               open.DialogResult = result
+                                           End If
                                            Exit For
                                        End If
                                    Next
                                End Sub
         Run(Sub() watch.Start())
-        Return Function() answered
+        Return Function() Run(Function() answered.Select(Function(f) f.Text).ToArray)
     End Function
 
     ''' <summary>
@@ -183,4 +187,69 @@ Public NotInheritable Class Program
                                 Return True
                             End Function))
     End Sub
+
+    ''' <summary>
+    ''' Chooses a file in the next file dialog as a user does: types its full path into the
+    ''' dialog's file-name box and presses Open.
+    ''' </summary>
+    Public Shared Sub ChooseFile(ByVal file As String)
+        Dim watch As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler watch.Tick, Sub()
+                                   For Each open As Form In Application.OpenForms
+                                       If Not open.Modal Then Continue For
+                                       Dim parts = Descendants(open).ToArray()
+                                       Dim name = parts.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                                       Dim button = parts.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open")
+                                       If name Is Nothing OrElse button Is Nothing Then Continue For
+                                       watch.Stop()
+                                       name.Text = file
+                                       button.PerformClick()
+                                       Exit For
+                                   Next
+                               End Sub
+        Run(Sub() watch.Start())
+    End Sub
+
+    Private Shared Iterator Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
+        For Each child As Control In parent.Controls
+            Yield child
+            For Each inner In Descendants(child)
+                Yield inner
+            Next
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Keeps what the stand-in charger stores across a test that changes it: its settings
+    ''' (registers 10-23) and EEPROM are read over the line now, before Connect, and written back
+    ''' on Dispose, once the program has started again. The charger is then sent to state 0, from
+    ''' which it starts again as after power-on.
+    ''' </summary>
+    Public Shared Function KeepCharger() As IDisposable
+        Return New ChargerMemory()
+    End Function
+
+    Private NotInheritable Class ChargerMemory
+        Implements IDisposable
+        Private ReadOnly registers As Byte() = Charger({100, 3, 0, 10, 0, 14}, 28)
+        Private ReadOnly eeprom As New List(Of Byte)
+
+        Public Sub New()
+            For at = 0 To 240 Step 16
+                eeprom.AddRange(Charger({100, 3, &HA5, CByte(at), 0, 8}, 16))
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Start()
+            Charger(New Byte() {100, &H10, 0, 10, 0, 14}.Concat(registers).ToArray())
+            Charger({100, &H10, 0, 24, 0, 2, &H55, 0, 0, 0})
+            ' An EEPROM write names its first address in the function byte (above 28); the last
+            ' block is moved back to end at address 255.
+            For at = 29 To 253 Step 16
+                Dim first = Math.Min(at, 240)
+                Charger(New Byte() {100, CByte(first), 0, 0, 0, 8}.Concat(eeprom.Skip(first).Take(16)).ToArray())
+            Next
+        End Sub
+    End Class
 End Class

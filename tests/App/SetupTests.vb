@@ -52,7 +52,7 @@ Public Class SetupTests
                         Program.Home.cclsetup_batchnumber.Text = "7000"
                         Program.Home.ccl_setup.PerformClick()
                     End Sub)
-        Assert.NotNull(warning())
+        Assert.NotEmpty(warning())
         Dim progress = Program.Run(Function() Global.SNTL150P_Interface_Suite.My.MyProject.Forms.Form2)
         Assert.True(Program.WaitFor(Function() progress.Visible AndAlso progress.formstatus.Text Like "Updating * of 11"), Program.Run(Function() progress.formstatus.Text))
         Assert.True(Program.WaitFor(Function() Program.Home.Visible AndAlso Program.Home.ccl_setup.Enabled), "the setup was not written")

@@ -10,7 +10,7 @@ Public Class TestReportTests
                         Program.Home.Panel_ChargerSetup.PerformClick()
                         Program.Home.ccl_testreport.PerformClick()
                     End Sub)
-        Assert.True(Program.WaitFor(Function() answered() IsNot Nothing, 60), "no report was saved")
+        Assert.True(Program.WaitFor(Function() answered().Any, 60), "no report was saved")
 
         Dim datecode = Program.Run(Function() Program.Home.connection_datecode.Text)
         Dim serial = Program.Run(Function() Program.Home.connection_serialnumber.Text)
