@@ -22,7 +22,7 @@ Public Class ConnectTests
             Program.Home.NewBatteryCheck.Value, Program.Home.NewAutoBoost.Value, Program.Home.newchargersplashscreen.Text})
         Dim tenths = Function(i As Integer) Format((r(2 * i - 20) * 256 + r(2 * i - 19)) / 10, "0.0")
         Assert.Equal(New Object() {tenths(10), tenths(11), tenths(14), tenths(15), r(12).ToString, CDec(r(15)) / 10,
-                                   CDec(r(16) * 256 + r(17)), CDec(r(18)), Text.Encoding.ASCII.GetString(name)}, shown)
+                                   CDec(r(16) * 256 + r(17)), CDec(r(18)), Text.Encoding.ASCII.GetString(name.Where(Function(c) c > 31 AndAlso c < 128).ToArray)}, shown)
     End Sub
 
     ' The rules under every exchange, on a Home of its own: its private reply buffers are reached

@@ -21,6 +21,6 @@ Public Class DashboardTests
         Assert.Equal(shown(7), shown(1))
         Assert.InRange(CDbl(shown(2)), (r(0) * 256 + r(1)) / 10 - 0.2, (r(0) * 256 + r(1)) / 10 + 0.2)
         Assert.InRange(CDbl(shown(3)), r(2) / 10 - 0.2, r(2) / 10 + 0.2)
-        Assert.Equal(New Object() {(r(3) And 1) <> 0, (r(3) And 2) <> 0, Text.Encoding.ASCII.GetString(name)}, shown.Skip(4).Take(3).ToArray())
+        Assert.Equal(New Object() {(r(3) And 1) <> 0, (r(3) And 2) <> 0, Text.Encoding.ASCII.GetString(name.Where(Function(c) c > 31 AndAlso c < 128).ToArray)}, shown.Skip(4).Take(3).ToArray())
     End Sub
 End Class
