@@ -6,6 +6,8 @@ Public Class DashboardTests
         Program.Start()
         Dim name = Program.Charger({100, 3, &HA5, 235, 0, 10}, 20)
         Program.Connect()
+        ' A charger just started by an earlier test settles in float first.
+        Assert.True(Program.WaitFor(Function() Program.Home.ActiveState.Text = "Float Mode", 30))
         Program.PauseAndWait()
         Dim r = Program.Charger({100, 3, 0, 0, 0, 10}, 20)   ' R0-R9
         Dim shown = Program.Run(Function()
