@@ -1,12 +1,10 @@
-Imports SNTL150P_Interface_Suite.My
-
 ''' <summary>
 ''' Job 19: the advanced CCL Setup panel a super user reaches. What is written is read back by a
 ''' new start and connection, which reads everything from the charger again.
 ''' </summary>
 Public Class AdvancedManufacturingTests
     Private Shared Function OpenAdvancedPanel() As Home
-        Program.Login(MySettingsProperty.Settings.superuserpasscode)
+        Program.LogIn(Settings.superuserpasscode)
         Program.Connect()
         Dim home = Program.Home
         Program.Run(Sub()

@@ -1,5 +1,3 @@
-Imports SNTL150P_Interface_Suite.My
-
 ''' <summary>
 ''' Job 17: calibration from the CCL Setup panel, by the Form3 wizard and by hand. The stand-in
 ''' charger turns its ADC counts into volts and amps with the factors it holds (R21, R22), so the
@@ -10,7 +8,7 @@ Public Class CalibrationTests
     Public Sub CalibrationWizard_WritesTheFactorsThatMakeTheChargerReadAsTheMeters()
         Program.Start()
         Using Program.KeepCharger()
-            Program.Login(MySettingsProperty.Settings.superuserpasscode)
+            Program.LogIn(Settings.superuserpasscode)
             Program.Connect()
             Program.Run(Sub()
                             Program.Home.Panel_ChargerSetup.PerformClick()
@@ -41,7 +39,7 @@ Public Class CalibrationTests
     Public Sub ManualCalibration_SendsATypedFactorAsTypedAndWorksOutOneFromAMeasuredValue()
         Program.Start()
         Using Program.KeepCharger()
-            Program.Login(MySettingsProperty.Settings.superuserpasscode)
+            Program.LogIn(Settings.superuserpasscode)
             Program.Connect()
             Dim home = Program.Home
             Program.Run(Sub()

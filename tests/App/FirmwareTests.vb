@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports SNTL150P_Interface_Suite.My
 
 Public Class FirmwareTests
     ''' <summary>

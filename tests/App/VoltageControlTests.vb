@@ -1,12 +1,11 @@
 Imports System.Reflection
-Imports SNTL150P_Interface_Suite.My
 
 ''' <summary>Job 18: PC voltage control from the CCL Setup panel.</summary>
 Public Class VoltageControlTests
     <Fact>
     Public Sub PcVoltageControl_ChargerRegulatesToTheTargetSetOnTheGaugeAndLeavesOnExit()
         Program.Start()
-        Program.Login(MySettingsProperty.Settings.superuserpasscode)
+        Program.LogIn(Settings.superuserpasscode)
         Program.Connect()
         Dim home = Program.Home
         Program.Run(Sub()

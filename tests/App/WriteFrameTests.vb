@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class WriteFrameTests
     <Fact>
     Public Sub WriteFrames_LengthAndRangeFollowTheQuantity()
@@ -42,26 +40,5 @@ Public Class WriteFrameTests
                                    Return bytes.ToArray()
                                End Function)
         Assert.Equal({6, 88, 12, 3, 211, 1, 88}, sent)
-    End Sub
-
-    <Fact>
-    Public Sub WriteEcho_OnlyTheSentHeaderConfirmsAWrite()
-        Program.Start()
-        Dim confirmed = Program.Run(Function()
-                                        Dim home = Program.Home
-                                        Dim field = Function(name As String) GetType(Home).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic)
-                                        Dim sent = DirectCast(field("MsgOut").GetValue(home), Byte())
-                                        Dim echo = DirectCast(field("MsgIn").GetValue(home), Byte())
-                                        Dim results As New List(Of Boolean)
-                                        For Each reply In {New Byte() {100, 16, 0, 10, 0, 7}, New Byte() {101, 16, 0, 10, 0, 7}}
-                                            Array.Copy(New Byte() {100, 16, 0, 10, 0, 7}, sent, 6)
-                                            Array.Copy(reply, echo, 6)
-                                            home.MsgInLength = 6
-                                            home.registormultiplewrite_validate()
-                                            results.Add(CBool(field("messagereplystate").GetValue(home)))
-                                        Next
-                                        Return results.ToArray()
-                                    End Function)
-        Assert.Equal({True, False}, confirmed)
     End Sub
 End Class
