@@ -8,25 +8,20 @@
 # stand-ins, built here into stubs/Line/build/: libptyioctl.so (LD_PRELOAD; answers the modem
 # ioctls a pty refuses) and libuser32.so (on LD_LIBRARY_PATH; FlashWindowEx for the program).
 #
-#   stubs/charger-line.sh start        build if needed, start line + charger in the background,
-#                                      print the export lines the program needs
+#   stubs/charger-line.sh start        build the native stand-ins if needed, start line + charger
+#                                      in the background, print the export lines the program needs
 #   stubs/charger-line.sh stop         stop them again
-#   stubs/charger-line.sh status       running or not, and where the logs are
-#   stubs/charger-line.sh env          print the export lines only
-#   stubs/charger-line.sh run CMD ...  run CMD with those variables set, e.g.
-#                                      stubs/charger-line.sh run mono path/to/the-program.exe
 #   stubs/charger-line.sh power-cycle  switch the charger off and on (it starts in its bootloader)
-#   stubs/charger-line.sh build        build the stand-ins only
-#   source stubs/charger-line.sh       start if not running and export the variables in this shell
 #
 # Typical: eval "$(stubs/charger-line.sh start)" && mono path/to/the-program.exe
 # Settings: CHARGER_PORT (/dev/ttyUSB0), CHARGER_ADDRESS (100), CHARGER_BOOT_WINDOW (3 s),
 # CHARGER_RUN_DIR (/tmp/charger-line: pid files, logs, the charger's end of the line).
-# Needs: socat, gcc, mono (mono-complete), dotnet SDK. Linking under /dev needs root.
+# Needs: socat, gcc, mono, and the charger built by the solution (dotnet build
+# SNTL150PInterfaceSuite.sln). Linking under /dev needs root.
 
 _cl_repo="$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)"
 _cl_build="$_cl_repo/stubs/Line/build"
-_cl_exe="$_cl_repo/stubs/Charger/bin/Release/net48/ChargerStandIn.exe"
+_cl_exe="$_cl_repo/stubs/Charger/bin/Debug/net48/ChargerStandIn.exe"
 _cl_port="${CHARGER_PORT:-/dev/ttyUSB0}"
 _cl_run="${CHARGER_RUN_DIR:-/tmp/charger-line}"
 
@@ -40,13 +35,7 @@ _cl_build_all() {
     if [ ! -f "$_cl_build/libuser32.so" ] || [ "$_cl_repo/stubs/Line/user32.c" -nt "$_cl_build/libuser32.so" ]; then
         gcc -shared -fPIC -O2 -Wall -o "$_cl_build/libuser32.so" "$_cl_repo/stubs/Line/user32.c" || return 1
     fi
-    local src newer=""
-    for src in "$_cl_repo"/stubs/Charger/*.vb "$_cl_repo"/stubs/Charger/Charger.vbproj; do
-        [ "$src" -nt "$_cl_exe" ] && newer=1
-    done
-    if [ ! -f "$_cl_exe" ] || [ -n "$newer" ]; then
-        dotnet build "$_cl_repo/stubs/Charger/Charger.vbproj" -c Release -nologo -v q >&2 || return 1
-    fi
+    [ -f "$_cl_exe" ] || { _cl_say "$_cl_exe is missing: build the solution first"; return 1; }
 }
 
 _cl_alive() { [ -f "$_cl_run/$1.pid" ] && kill -0 "$(cat "$_cl_run/$1.pid")" 2>/dev/null; }
@@ -129,31 +118,11 @@ _cl_main() {
     case "${1:-}" in
         start) _cl_start && _cl_env ;;
         stop) _cl_stop ;;
-        env) _cl_env ;;
-        build) _cl_build_all ;;
-        status)
-            if _cl_alive socat && _cl_alive charger; then
-                _cl_say "running: $_cl_port, log $_cl_run/charger.log"
-            else
-                _cl_say "not running"; return 1
-            fi ;;
         power-cycle)
             _cl_alive charger || { _cl_say "not running"; return 1; }
             touch "$_cl_run/power-cycle" ;;
-        run)
-            shift
-            [ $# -gt 0 ] || { _cl_say "run: give a command"; return 2; }
-            eval "$(_cl_env)"
-            exec "$@" ;;
-        *) sed -n '2,26p' "${BASH_SOURCE[0]}" | sed 's/^# \{0,1\}//' >&2; return 2 ;;
+        *) sed -n '2,20p' "${BASH_SOURCE[0]}" | sed 's/^# \{0,1\}//' >&2; return 2 ;;
     esac
 }
 
-if [ "${BASH_SOURCE[0]}" != "$0" ]; then
-    # Sourced: start if needed and export the variables into the calling shell.
-    if _cl_start; then eval "$(_cl_env)"; fi
-    unset -f _cl_say _cl_build_all _cl_alive _cl_prepend _cl_env _cl_stop _cl_start _cl_main
-    unset _cl_repo _cl_build _cl_exe _cl_port _cl_run
-else
-    _cl_main "$@"
-fi
+_cl_main "$@"

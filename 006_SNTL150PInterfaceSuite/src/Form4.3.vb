@@ -209,12 +209,8 @@ Partial Public Class Form4
     Private Sub save_setupdetails()
         Dim tempstring As String
         Dim tempvalue, tempmin As Integer
-        'work out notifications minimum
-        If Core_12V.Enabled = False Then
-            tempmin = 80
-        Else
-            tempmin = 160
-        End If
+        'the PSU minimum, which this line carries in field 20
+        tempmin = 75
         tempstring = ""
         tempstring = setuplist.Text
         tempstring = tempstring & "@" & newsplashscreen.Text
@@ -244,9 +240,9 @@ Partial Public Class Form4
             tempstring = tempstring & "@" & "0"
 
         Else
-            ' The threshold is rounded to whole volts, scaled by ten, then offset by the mode
-            ' minimum. For example, 10 V in 12 V mode gives 100 - 80 = 20, and 20 V in 24 V mode
-            ' gives 200 - 160 = 40. The values 255 and 0 are taken by the two checkbox choices.
+            ' The threshold is rounded to whole volts, scaled by ten, then offset by the PSU
+            ' minimum (field 20, 75). For example, 10 V gives 100 - 75 = 25, and 20 V gives
+            ' 200 - 75 = 125. The values 255 and 0 are taken by the two checkbox choices.
             tempstring = tempstring & "@" & ((Convert.ToInt32(NewBatteryMissingvdc.Value) * 10) - tempmin).ToString
         End If
         If Profile_BoostDropOutDisabled.Checked = True Then

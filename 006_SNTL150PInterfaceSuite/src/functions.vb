@@ -166,10 +166,10 @@ Public Class functions
     ''' </summary>
     Public Function four_bytes(ByVal val1 As Object, ByVal val2 As Object, ByVal val3 As Object, ByVal val4 As Object) As UInteger
 
-        Dim total_1 As Integer
-        Dim total_2 As Integer
-        Dim total_3 As Integer
-        Dim total_4 As Integer
+        Dim total_1 As Long
+        Dim total_2 As Long
+        Dim total_3 As Long
+        Dim total_4 As Long
         total_4 = val4 * 16777216
         total_3 = val3 * 65536
         total_2 = val2 * 256

@@ -21,6 +21,7 @@ Public Class AdvancedManufacturingTests
             Dim home = OpenAdvancedPanel()
             Program.Run(Sub()
                             home.new_serial_number.Text = "000418"
+                            home.new_batch_number.Text = "3000000000"
                             home.update_charger_id.PerformClick()
                             home.Soak_Reset.PerformClick()
                             home.Core_12V.PerformClick()
@@ -29,12 +30,14 @@ Public Class AdvancedManufacturingTests
                             home.resetChargerTimers.PerformClick()
                         End Sub)
             Assert.True(Program.WaitFor(Function() {52, 55, 59, 60, 67, 68, 69, 71}.All(Function(i) Not home.SDR(i))), "writes")
+            ' A batch above 2147483647 reads back whole, here and on the next connection.
+            Assert.True(Program.WaitFor(Function() home.charger_active_batchnumber = "3000000000"), "batch")
 
             Program.Start()
             Program.Connect()
             home = Program.Home
-            Assert.Equal({"000418", "False", "120", "120", "0"}, Program.Run(Function() New String() {
-                home.connection_serialnumber.Text, home.SoakTestState._Value.ToString, home.charger_active_nominal.ToString,
+            Assert.Equal({"000418", "3000000000", "False", "120", "120", "0"}, Program.Run(Function() New String() {
+                home.connection_serialnumber.Text, home.new_batch_number.Text, home.SoakTestState._Value.ToString, home.charger_active_nominal.ToString,
                 home.power_value.Value.ToString, (home.poweron_days.Value + home.poweron_hours.Value + home.poweron_mins.Value).ToString}))
         End Using
     End Sub

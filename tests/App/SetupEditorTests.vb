@@ -89,4 +89,38 @@ Public Class SetupEditorTests
         Assert.Equal({"Bench 24V", "Standard 24V"}, OneClickNames())
         Assert.Equal("*.*", filter.Split("|"c).Last())
     End Sub
+
+    <Fact>
+    Public Sub SetupEditor_BatteryMissingVoltageLoadsAndAppliesAsSaved()
+        Program.Start()
+        Dim editor = OpenEditor()
+        Program.Answer(DialogResult.OK)
+        Dim loaded = Program.Run(Function()
+                                     editor.setuplist.Text = "Bench 24V"
+                                     editor.newbatterymissing_remainatfloat.Checked = False
+                                     editor.NewBatteryMissingvdc.Value = 20D
+                                     editor.Save_setup.PerformClick()
+                                     editor.setuplist.SelectedIndex = 1
+                                     editor.setuplist.SelectedIndex = 0
+                                     Return editor.NewBatteryMissingvdc.Value
+                                 End Function)
+        Assert.Equal(20D, loaded)
+        Program.Run(Sub()
+                        editor.exit_editor.PerformClick()
+                        Program.Home.Panel_Settings.PerformClick()
+                    End Sub)
+
+        Using Program.KeepCharger()
+            Program.Connect()
+            Program.Run(Sub()
+                            Program.Home.Panel_ChargerProfile.PerformClick()
+                            Program.Home.oneclick_list.SelectedIndex = 0
+                            Program.Home.oneclick_download.PerformClick()
+                        End Sub)
+            Assert.True(Program.WaitFor(Function() Program.Home.Visible AndAlso Program.Home.oneclick_download.Enabled), "the setup was not written")
+            Program.Start()
+            Program.Connect()
+            Assert.Equal("20.0", Program.Run(Function() Program.Home.CurrentBatteryMissing.Text))
+        End Using
+    End Sub
 End Class
