@@ -87,7 +87,7 @@ Public Class FirmwareTests
         File.WriteAllText(Path.Combine(folder, "wizard.pro"), "WIZ-24@Wizard 24V setup@SNTL150P Setup Profile@270@286@248@90@220@300@12@50@60@30@0@255@88@28@88@255@240@75@2@1@360@120@80")
         Using Program.KeepCharger()
             Program.Run(Sub()
-                            Program.Home.SystemCOMChannel.SelectedItem = If(Environment.GetEnvironmentVariable("CHARGER_PORT"), "/dev/ttyUSB0")
+                            Program.Home.SystemCOMChannel.SelectedItem = Program.ChargerPort
                             Program.Home.firmwareproupload.PerformClick()
                         End Sub)
             Dim wizard = Program.Run(Function() MyProject.Forms.Form5)

@@ -109,12 +109,15 @@ Public NotInheritable Class Program
         Return Function() Run(Function() answered.Select(Function(f) f.Text).ToArray)
     End Function
 
+    ''' <summary>The stand-in charger's port: CHARGER_PORT, else /dev/ttyUSB0.</summary>
+    Public Shared ReadOnly Property ChargerPort As String = If(Environment.GetEnvironmentVariable("CHARGER_PORT"), "/dev/ttyUSB0")
+
     ''' <summary>
-    ''' Connects to the stand-in charger as a user does: picks its port (CHARGER_PORT, else
-    ''' /dev/ttyUSB0) in the Settings panel, presses Scan And Connect and waits for the 21 reads.
+    ''' Connects to the stand-in charger as a user does: picks its port (ChargerPort) in the
+    ''' Settings panel, presses Scan And Connect and waits for the 21 reads.
     ''' </summary>
     Public Shared Sub Connect()
-        Dim port As String = If(Environment.GetEnvironmentVariable("CHARGER_PORT"), "/dev/ttyUSB0")
+        Dim port As String = ChargerPort
         Run(Sub()
                 Home.SystemCOMChannel.SelectedItem = port
                 Home.ScanNetwork.PerformClick()
@@ -144,7 +147,7 @@ Public NotInheritable Class Program
     ''' round of an earlier test's Home, still finishing on the line, is asked for again.
     ''' </summary>
     Public Shared Function Charger(ByVal frame As Byte(), Optional ByVal dataBytes As Integer = 0) As Byte()
-        Dim port As String = If(Environment.GetEnvironmentVariable("CHARGER_PORT"), "/dev/ttyUSB0")
+        Dim port As String = ChargerPort
         Dim reply(5 + dataBytes) As Byte
         For attempt As Integer = 1 To 3
             Using line As New IO.Ports.SerialPort(port, 1200)
