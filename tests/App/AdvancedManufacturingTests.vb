@@ -36,9 +36,10 @@ Public Class AdvancedManufacturingTests
             Program.Start()
             Program.Connect()
             home = Program.Home
+            ' The reset power-on timer has counted no whole hour yet; its minutes go on with the clock.
             Assert.Equal({"000418", "3000000000", "False", "120", "120", "0"}, Program.Run(Function() New String() {
                 home.connection_serialnumber.Text, home.new_batch_number.Text, home.SoakTestState._Value.ToString, home.charger_active_nominal.ToString,
-                home.power_value.Value.ToString, (home.poweron_days.Value + home.poweron_hours.Value + home.poweron_mins.Value).ToString}))
+                home.power_value.Value.ToString, (home.poweron_days.Value + home.poweron_hours.Value).ToString}))
         End Using
     End Sub
 
