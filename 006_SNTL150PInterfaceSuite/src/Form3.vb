@@ -273,9 +273,10 @@ Public Class Form3
             End If
 
             ' Both steps are done, either updated or skipped. The output is switched off using the
-            ' same bit pattern as Output_Off_Click, and Start becomes usable again.
+            ' same bit pattern as Output_Off_Click, and Start becomes usable again unless a restore
+            ' is still waiting for the charger.
             If Not (updated_current = False Or updated_voltage = False) Then
-                Start.Enabled = True
+                Start.Enabled = Not restore_default_calibration
                 CSM_PWMValue.Visible = False
                 PWM_minus1.Visible = False
                 PWM_minus10.Visible = False
