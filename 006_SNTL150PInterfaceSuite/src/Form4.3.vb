@@ -159,13 +159,13 @@ Partial Public Class Form4
         Dim errorcount As Boolean
         setup_error = False
         'check entries to make sure they are within rules
-        If newsplashscreen.Text = "" Then
+        If newsplashscreen.Text = "" Or newsplashscreen.Text.Contains("@") Then
             newsplashscreen.BackColor = Color.Red
             setup_error = True
         Else
             newsplashscreen.BackColor = Color.Black
         End If
-        If setuplist.Text = "" Then
+        If setuplist.Text = "" Or setuplist.Text.Contains("@") Then
             setuplist.BackColor = Color.Red
             setup_error = True
         Else
@@ -349,6 +349,8 @@ Partial Public Class Form4
             File.AppendAllText(Home.appPath & setups_file, tempstring)
         Catch ex As Exception
             MsgBox("Custom Setup Data Save Failed", vbInformation, "SNTL150P Interface Suite - Custom Setup")
+            refresh_setup()
+            Exit Sub
         End Try
         sort_setup_data()
         refresh_setup()
