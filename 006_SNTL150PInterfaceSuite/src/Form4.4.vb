@@ -272,9 +272,9 @@ Partial Public Class Form4
         If result = DialogResult.Cancel Then Exit Sub    'Dont save if user cancels the save screen
         file_name = SaveFileDialog1.FileName
         Try
-            ' AppendAllText adds to an existing file instead of replacing it. Import reads only
-            ' the first line, so a setup appended after others is not the one read back.
-            IO.File.AppendAllText(file_name, exported_profile)
+            ' WriteAllText replaces an existing file, so import reads back this setup from the
+            ' first line.
+            IO.File.WriteAllText(file_name, exported_profile)
             MsgBox("Custom Setup Data Exported Complete", MsgBoxStyle.Information, "SNTL150P Interface Suite - Custom Setup")
         Catch ex As Exception
             MsgBox("Custom Setup Data Export Failed", MsgBoxStyle.Information, "SNTL150P Interface Suite - Custom Setup")
@@ -338,12 +338,14 @@ Partial Public Class Form4
         End If
 
         profilestring = Convert.ToInt32(newprofile_article(15))
-        ' When the flag is 88, BoostDropOut.Enabled is left as it was. When it is not, the
-        ' disabled checkbox is not cleared.
+        ' 88 marks boost drop-out as disabled. Otherwise the field is a voltage in tenths.
         If profilestring = 88 Then
             Profile_BoostDropOutDisabled.Checked = True
+            BoostDropOut.Enabled = False
         Else
             BoostDropOut.Value = profilestring / 10
+            Profile_BoostDropOutDisabled.Checked = False
+            BoostDropOut.Enabled = True
         End If
 
         profilestring = Convert.ToInt32(newprofile_article(16))

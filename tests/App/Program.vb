@@ -97,7 +97,9 @@ Public NotInheritable Class Program
                                            answered.Add(open)
                                            If answered.Count = results.Length Then watch.Stop()
                                            If result = DialogResult.OK AndAlso open.AcceptButton IsNot Nothing Then
-                                               open.AcceptButton.PerformClick()
+                                               ' Pressed after this tick, so a dialog the press opens is answered too.
+                                               Dim accept = open.AcceptButton
+                                               open.BeginInvoke(Sub() accept.PerformClick())
                                            Else
                                                open.DialogResult = result
                                            End If

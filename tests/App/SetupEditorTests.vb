@@ -61,15 +61,17 @@ Public Class SetupEditorTests
         Dim folder = Program.Start()
         Dim setups = Path.Combine(folder, "setups.pro")
         Dim exported = Path.Combine(folder, "bench.pro")
+        File.WriteAllText(exported, "Old 24V@an earlier export" & Environment.NewLine)
         Dim editor = OpenEditor()
-        Dim answered = Program.Answer(DialogResult.OK, DialogResult.OK, DialogResult.OK)
+        ' The save dialog asks before it replaces the file, and is answered Yes.
+        Dim answered = Program.Answer(DialogResult.OK, DialogResult.OK, DialogResult.Yes, DialogResult.OK)
         Program.Run(Sub()
                         editor.setuplist.Text = "Bench 24V"
                         editor.NewPLimit.Value = 150
                         editor.SaveFileDialog1.FileName = exported
                         editor.export_setup.PerformClick()
                     End Sub)
-        Assert.Equal(3, answered().Length)
+        Assert.Equal(4, answered().Length)
         Dim line = File.ReadAllLines(exported).Single()
         Assert.Equal({"Bench 24V", "150"}, {Names({line})(0), line.Split("@"c)(25)})
         Assert.Contains(line, File.ReadAllLines(setups))
