@@ -230,7 +230,7 @@ Partial Public Class Home
             totaltime = HOLDING_REGISTERS(13, 0)
         End If
 
-        If ActiveCommissioningChargeState._Value = False And charger_active_state = 6 Then
+        If ActiveCommissioningChargeState._Value = True And charger_active_state = 6 Then
             totaltime = (EEPROM(86) * 256) + EEPROM(87)
         End If
 
