@@ -454,7 +454,7 @@ Partial Public Class Home
         Try
             ' OpenFile is used only to test that the file can be opened. The content is read by
             ' ReadAllLines.
-            OpenFileDialog1.OpenFile()
+            OpenFileDialog1.OpenFile().Close()
         Catch ex As Exception
             MsgBox("Error Opening File", Microsoft.VisualBasic.MsgBoxStyle.Exclamation, "File Error!")
             Exit Sub
@@ -470,16 +470,17 @@ Partial Public Class Home
 
         ' cf is one ahead of the index being read, and programdata(1) only seeds the loop test.
         ' The scan ends at the first line not starting with ":". Reaching the end of the file
-        ' first is reported as an invalid line count.
+        ' first without an end-of-file record is reported as an invalid line count.
         cf = 1
 
         'File length check
         ProgressBar1.Maximum = programdata.Length
         ProgressBar1.Value = 0
 
-        line = programdata(cf)
+        line = If(programdata.Length > cf, programdata(cf), "")
         While Microsoft.VisualBasic.Left(line, 1) = ":" 'Making sure file is in the correct format
-            If cf >= programdata.Length Then
+            If cf > programdata.Length Then
+                If total_line_numbers > 0 Then Exit While
                 FirmwareFileUploadInstruction.Text = "Invalid number of lines"
                 FirmwareFileUploadInstruction.Refresh()
                 Firmware_Program.Enabled = False
@@ -625,9 +626,11 @@ Partial Public Class Home
 
                 SetTextboxText_threadsafe(RXIn, "")
 
+                Dim rxtext As String = ""
                 For j = 0 To MsgInLength - 1
-                    SetTextboxText_threadsafe(RXIn, RXIn.Text & MsgIn(j).ToString & " ")
+                    rxtext = rxtext & MsgIn(j).ToString & " "
                 Next
+                SetTextboxText_threadsafe(RXIn, rxtext)
                 SetTextboxText_threadsafe(ReceiveLength, MsgInLength.ToString)
             End If
 

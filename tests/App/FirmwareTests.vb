@@ -4,7 +4,7 @@ Public Class FirmwareTests
     ''' <summary>
     ''' A firmware file as the program takes it: Intel HEX records up to the end-of-file record,
     ''' then the changelog the program can show. The file check reads records up to the first
-    ''' line that is not one, so the file has lines after its end record.
+    ''' line that is not one, or to the end of the file.
     ''' </summary>
     Private Shared ReadOnly Firmware As String() = {
         ":10000000A7CC60749BF44A53D72E96AA90E2CA1AE2",
@@ -54,7 +54,8 @@ Public Class FirmwareTests
     <Fact>
     Public Sub UpdateFirmware_SendsEveryLineToTheBootloaderThenConnectsAgain()
         Dim folder = Program.Start()
-        File.WriteAllLines(Path.Combine(folder, "v14.hex"), Firmware)
+        ' A file may end with its end record, with no changelog after it.
+        File.WriteAllLines(Path.Combine(folder, "v14.hex"), Firmware.Take(8))
         Program.Connect()
         ProgramFirmware(Path.Combine(folder, "v14.hex"))
         Dim home = Program.Home
