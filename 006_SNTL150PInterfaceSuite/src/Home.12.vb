@@ -506,7 +506,7 @@ Partial Public Class Home
             End Try
             'use active charger batch number
             Try
-                user_batch_number = Convert.ToInt32(charger_active_batchnumber)
+                user_batch_number = Convert.ToUInt32(charger_active_batchnumber)
             Catch ex2 As Exception
                 ' Batch text that will not convert falls back to four_bytes(255, 255, 255, 255)
                 ' instead of stopping the setup.

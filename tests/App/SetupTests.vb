@@ -23,14 +23,19 @@ Public Class SetupTests
             "Default 12V@Sentinel 150P@SNTL150P Setup Profile@136@144@125@60@110@150@6@50@60@30@0@255@88@28@88@255@120@75@2@1@360@120@80",
             "Default 24V@Sentinel 150P@SNTL150P Setup Profile@274@287@249@75@224@298@12@60@120@30@0@255@88@21@88@255@240@75@2@1@360@120@80"}))
         Program.LogIn(Settings.passkey2)
-        Program.Connect()
-        Program.Run(Sub() Program.Home.ResetToFactoryDefault.PerformClick())
-        Assert.True(Program.WaitFor(Function() Program.Home.Visible AndAlso Program.Home.ResetToFactoryDefault.Enabled), "the defaults were not written")
+        Using Program.KeepCharger()
+            ' The charger's batch, 3000000000, is above 2147483647 and is written back as it was.
+            Program.Charger({100, 58, 0, 0, 0, 1, 94, 0})
+            Program.Charger({100, 210, 0, 0, 0, 1, 178, 208})
+            Program.Connect()
+            Program.Run(Sub() Program.Home.ResetToFactoryDefault.PerformClick())
+            Assert.True(Program.WaitFor(Function() Program.Home.Visible AndAlso Program.Home.ResetToFactoryDefault.Enabled), "the defaults were not written")
 
-        Program.Start()
-        Program.Connect()
-        Assert.Equal({"27.4", "75", "22.4", "29.8", "6.0 Amps", "120 Mins", "21 Day(s)"},
-                     Program.Run(Function() {Program.Home.ActiveFloat, Program.Home.ActiveBoostTimer, Program.Home.ActiveLow, Program.Home.ActiveHigh, Program.Home.CurrentILimit, Program.Home.CurrentBatteryCheck, Program.Home.CurrentAutoBoost}.Select(Function(l) l.Text).ToArray))
+            Program.Start()
+            Program.Connect()
+            Assert.Equal({"27.4", "75", "22.4", "29.8", "6.0 Amps", "120 Mins", "21 Day(s)", "3000000000"},
+                         Program.Run(Function() {Program.Home.ActiveFloat, Program.Home.ActiveBoostTimer, Program.Home.ActiveLow, Program.Home.ActiveHigh, Program.Home.CurrentILimit, Program.Home.CurrentBatteryCheck, Program.Home.CurrentAutoBoost, Program.Home.new_batch_number}.Select(Function(l) l.Text).ToArray))
+        End Using
     End Sub
 
     <Fact>
