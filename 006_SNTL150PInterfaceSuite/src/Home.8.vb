@@ -361,7 +361,7 @@ Partial Public Class Home
         Try
             ' This only tests that the chosen file opens. On failure the chart and buttons go back
             ' to the live state before anything is loaded.
-            OpenFileDialog2.OpenFile()
+            OpenFileDialog2.OpenFile().Close()
         Catch ex As Exception
             MsgBox("Error Opening File", MsgBoxStyle.Exclamation, "File Error!")
             AxStrip1.ClearAll()
