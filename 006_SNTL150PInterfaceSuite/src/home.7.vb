@@ -854,11 +854,16 @@ Partial Public Class Home
     End Sub
 
     ''' <summary>
-    ''' Only logins without level 2 are checked. A level 2 login saves any values as entered.
+    ''' Only logins without level 2 are checked. A level 2 login saves any values as entered,
+    ''' but no login saves a name holding @, which separates the fields of the file.
     ''' </summary>
     Private Sub CustomProfile_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomProfile_Save.Click
         'dont allow the saving of stock profiles, so add the next available number of profiles to reflect the next available custom location
 
+        If CustomProfileName.Text.Contains("@") Then
+            MsgBox("Profile Name cannot contain @", MsgBoxStyle.Exclamation, "Invalid Value")
+            Exit Sub
+        End If
         If userloginlevel(2) = False Then
             ' Float must be at least 10.0 V; a lower value is reset to 10 and nothing is saved.
             If CustomProfileFloat.Value < 10 Then
