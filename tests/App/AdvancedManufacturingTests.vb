@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 19: the advanced CCL Setup panel a super user reaches. What is written is read back by a
+''' The advanced CCL Setup panel a super user reaches. What is written is read back by a
 ''' new start and connection, which reads everything from the charger again.
 ''' </summary>
 Public Class AdvancedManufacturingTests

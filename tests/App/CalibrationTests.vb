@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 17: calibration from the CCL Setup panel, by the Form3 wizard and by hand. The stand-in
+''' Calibration from the CCL Setup panel, by the Form3 wizard and by hand. The stand-in
 ''' charger turns its ADC counts into volts and amps with the factors it holds (R21, R22), so the
 ''' volts and amps Home shows after a calibration are the factors read back from the charger.
 ''' </summary>

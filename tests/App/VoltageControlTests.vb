@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Job 18: PC voltage control from the CCL Setup panel.</summary>
+''' <summary>PC voltage control from the CCL Setup panel.</summary>
 Public Class VoltageControlTests
     <Fact>
     Public Sub PcVoltageControl_ChargerRegulatesToTheTargetSetOnTheGaugeAndLeavesOnExit()
