@@ -624,8 +624,6 @@ Partial Public Class Home
             port_messagerx()
             If remote_update = False Then
 
-                SetTextboxText_threadsafe(RXIn, "")
-
                 Dim rxtext As String = ""
                 For j = 0 To MsgInLength - 1
                     rxtext = rxtext & MsgIn(j).ToString & " "
