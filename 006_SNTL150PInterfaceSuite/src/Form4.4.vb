@@ -291,6 +291,12 @@ Partial Public Class Form4
         If result = DialogResult.Cancel Then Exit Sub
         file_name = OpenFileDialog1.FileName
         Dim newprofile_file() As String = IO.File.ReadAllLines(file_name)
+        ' An empty file, or one whose first line holds fewer than the 21 fields read below
+        ' unguarded, is no setup export: refused before any field is set.
+        If newprofile_file.Length = 0 OrElse newprofile_file(0).Split("@").Length < 21 Then
+            MsgBox("Custom Setup Data Import Failed", MsgBoxStyle.Information, "SNTL150P Interface Suite - Custom Setup")
+            Exit Sub
+        End If
         Dim newprofile As String = newprofile_file(0)
         newprofile_article = newprofile.Split("@")
 

@@ -125,4 +125,21 @@ Public Class SetupEditorTests
             Assert.Equal("20.0", Program.Run(Function() Program.Home.CurrentBatteryMissing.Text))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SetupEditor_ImportOfAFileHoldingNoSetupIsRefused()
+        Dim folder = Program.Start()
+        Dim notes = Path.Combine(folder, "notes.txt")
+        File.WriteAllText(notes, "Bench charger, 24 V" & Environment.NewLine)
+        Dim editor = OpenEditor()
+        Dim before = Program.Run(Function() editor.setuplist.Text)
+        Dim answered = Program.Answer(DialogResult.OK, DialogResult.OK)
+        Dim name = Program.Run(Function()
+                                   editor.OpenFileDialog1.FileName = notes
+                                   editor.Gradiant_button1.PerformClick()
+                                   Return editor.setuplist.Text
+                               End Function)
+        Assert.Equal("SNTL150P Interface Suite - Custom Setup", answered().Last())
+        Assert.Equal(before, name)
+    End Sub
 End Class
