@@ -384,8 +384,8 @@ Partial Public Class Home
     End Sub
 
     ''' <summary>
-    ''' Starts as good. Only a reply of exactly 6 bytes is compared byte for byte with the request,
-    ''' and any mismatch marks it bad. A reply of any other length is not compared.
+    ''' Good only if the reply is exactly 6 bytes and matches the request byte for byte. No reply,
+    ''' or a reply of any other length, is bad.
     ''' </summary>
     Sub registormultiplewrite_validate()
         '''''''' MASTER MODE ''''''''
@@ -393,7 +393,7 @@ Partial Public Class Home
 
         'http://www.cis.uab.edu/info/ModbusProtocol.htm
 
-        messagereplystate = True
+        messagereplystate = MsgInLength = 6
 
         If MsgInLength = 6 Then
             For i As Integer = 0 To 5

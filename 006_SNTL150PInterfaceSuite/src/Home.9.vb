@@ -451,8 +451,8 @@ Partial Public Class Home
         '-----------------------------------------------SDR SETUP-------------------------------------
         For i As Integer = 0 To 99
             ' Each SDR flag marks one pending request. The flag is cleared when the reply is
-            ' good, so an unanswered read is retried on the next run of this worker; a write
-            ' counts as done unless its 6-byte echo differs (registormultiplewrite_validate).
+            ' good, so an unanswered read or write is retried on the next run of this worker; a
+            ' write counts as done once its 6-byte echo matches (registormultiplewrite_validate).
             If SDR(i) Then
                 Thread.Sleep(sleep_between_messages)
                 SDR_Set_150P(i)

@@ -56,16 +56,14 @@ Public Class ConnectTests
         Program.Run(Sub() home.Dispose())
     End Sub
 
-    ' A write counts as done unless a 6-byte reply differs from the request's header. That no reply
-    ' counts as done is meant: the reset (SDR 99, new state 12) sends the charger into its
-    ' bootloader, which need not answer, and the firmware upload waits for that flag to clear
-    ' (Home.11.vb, firmware_pending And SDR(99) = False).
+    ' A write counts as done only when the reply is the request's 6-byte header: with no reply the
+    ' write stays pending and is sent again.
     <Fact>
-    Public Sub WriteReply_BadOnlyWhenTheEchoDiffers()
+    Public Sub WriteReply_GoodOnlyWhenItEchoesTheHeader()
         Dim home As Home = Program.Run(Function() New Home())
         Dim request As Byte() = {100, 16, 0, 24, 0, 2, 85, 0, 0, 12}
         Assert.True(Exchange(home, request, request.Take(6).ToArray(), AddressOf home.registormultiplewrite_validate))
-        Assert.True(Exchange(home, request, {}, AddressOf home.registormultiplewrite_validate))
+        Assert.False(Exchange(home, request, {}, AddressOf home.registormultiplewrite_validate))
         For i As Integer = 0 To 5
             Dim echo = request.Take(6).ToArray()
             echo(i) = CByte(echo(i) Xor 1)

@@ -19,4 +19,26 @@ Public Class GlobalSettingsTests
         Assert.Equal(4.5D, Program.Run(Function() Program.Home.NewILimit.Value))
         Assert.Equal(alarms, Program.Run(Function() {Program.Home.ActiveLow.Text, Program.Home.ActiveHigh.Text}))
     End Sub
+
+    <Fact>
+    Public Sub DownloadToCharger_AWriteLeftUnansweredIsSentAgain()
+        Program.Start()
+        Program.LogIn(Settings.passkey2)
+        Using Program.KeepCharger()
+            Program.Connect()
+            ' Switched off and on, the charger answers no frame for the seconds its bootloader waits.
+            File.WriteAllText(Path.Combine(If(Environment.GetEnvironmentVariable("CHARGER_RUN_DIR"), "/tmp/charger-line"), "power-cycle"), "")
+            Threading.Thread.Sleep(1000)
+            Program.Run(Sub()
+                            Program.Home.Panel_ChargerSettings.PerformClick()
+                            Program.Home.NewILimit.Value = 3.5D
+                            Program.Home.GlobalSettingsUpload.PerformClick()
+                        End Sub)
+            Assert.True(Program.WaitFor(Function() Program.Home.GlobalSettingsUpload.Enabled, 30), "the settings were not written")
+
+            Program.Start()
+            Program.Connect()
+            Assert.Equal("3.5 Amps", Program.Run(Function() Program.Home.CurrentILimit.Text))
+        End Using
+    End Sub
 End Class
