@@ -103,7 +103,7 @@ Public Class FirmwareTests
             ' The charger is off: the first line goes unanswered and is sent again.
             Threading.Thread.Sleep(500)
             Assert.True(Program.Run(Function() home.ISP.IsBusy AndAlso home.Progresstext.Text = "Turn On SNTL150P Now"))
-            File.WriteAllText(Path.Combine(If(Environment.GetEnvironmentVariable("CHARGER_RUN_DIR"), "/tmp/charger-line"), "power-cycle"), "")
+            Program.PowerCycleCharger()
             Assert.True(Program.WaitFor(Function() wizard.IsDisposed AndAlso home.program_state > 0 AndAlso home.Visible, 60), "setup")
             Assert.Equal("Upload Completed", Program.Run(Function() home.Progresstext.Text))
 

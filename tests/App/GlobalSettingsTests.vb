@@ -27,8 +27,7 @@ Public Class GlobalSettingsTests
         Using Program.KeepCharger()
             Program.Connect()
             ' Switched off and on, the charger answers no frame for the seconds its bootloader waits.
-            File.WriteAllText(Path.Combine(If(Environment.GetEnvironmentVariable("CHARGER_RUN_DIR"), "/tmp/charger-line"), "power-cycle"), "")
-            Threading.Thread.Sleep(1000)
+            Program.PowerCycleCharger()
             Program.Run(Sub()
                             Program.Home.Panel_ChargerSettings.PerformClick()
                             Program.Home.NewILimit.Value = 3.5D

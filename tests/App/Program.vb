@@ -127,6 +127,16 @@ Public NotInheritable Class Program
         Assert.True(WaitFor(Function() Home.program_state > 0 AndAlso Not Home.initial_sdr_connections, 60), "no charger answered on " & port)
     End Sub
 
+    ''' <summary>
+    ''' Switches the stand-in charger off and on (as stubs/charger-line.sh power-cycle does) and
+    ''' waits until it has taken the signal: it then waits in its bootloader, answering no frame.
+    ''' </summary>
+    Public Shared Sub PowerCycleCharger()
+        Dim signal As String = Path.Combine(If(Environment.GetEnvironmentVariable("CHARGER_RUN_DIR"), "/tmp/charger-line"), "power-cycle")
+        File.WriteAllText(signal, "")
+        Assert.True(WaitFor(Function() Not File.Exists(signal)), "the charger was not switched off and on")
+    End Sub
+
     Public Shared ReadOnly Property Home As Home
         Get
             Return Run(Function() Global.SNTL150P_Interface_Suite.My.MyProject.Forms.Home)
